@@ -1,0 +1,17 @@
+Public Class Clear_memory
+
+    ''' <summary>
+    ''' Only this handler yields OK, and Enter reaches it via AcceptButton. Escape and the close box
+    ''' give Cancel.
+    ''' </summary>
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+End Class

@@ -1,0 +1,462 @@
+Partial Public Class Form1
+   Inherits System.Windows.Forms.Form
+
+   ''' <summary>
+   ''' Asks the user to save raw data that has not been saved yet. It writes the same .ldf layout as
+   ''' SAVE_RAW_DATA_Click but leaves FILE_NAME_BOX unchanged.
+   ''' </summary>
+   Private Sub DATA_NOT_SAVED()
+      On Error GoTo err_dataNOTSAVED
+
+
+      ' Set Save Dialog Box properties.
+      SaveFileDialog1.FileName = ""
+      Beep()
+      SaveFileDialog1.Title = "Raw data is not saved! Save to Disk now?"
+      SaveFileDialog1.Filter = "AquaLogger Files (*.ldf)|*.ldf"
+      SaveFileDialog1.DefaultExt = "AquaLogger Files (*.ldf)|*.ldf"
+      SaveFileDialog1.AddExtension = True
+      SaveFileDialog1.FilterIndex = 2
+
+      ' Display the Save Dialog Box.
+      SaveFileDialog1.ShowDialog()
+
+      ' An empty file name means the dialog was cancelled, so nothing is written and Filesaved
+      ' keeps its value.
+      If SaveFileDialog1.FileName = "" Then
+         Exit Sub
+      End If
+
+      ' The inner loop runs from 0 to SENT_LENGTH inclusive, so each record writes 321 fields
+      ' (indexes 0 to 320). Data must have a second dimension of at least 321.
+      SENT_LENGTH = 320
+
+      ' Get the file name selected. This can either be standard files or
+      ' files on the network.
+      Filename = SaveFileDialog1.FileName
+
+      ' File number 1 is shared with SAVE_RAW_DATA_Click and File_Corrupt, so only one of them can
+      ' have it open at a time.
+      FileOpen(1, Filename, OpenMode.Output, OpenAccess.Write)
+      Refresh()
+
+      ' Errors up to here, including a failed FileOpen, go to the handler. From here on a failing
+      ' statement is skipped, so the rest of the file is still written and Filesaved still becomes
+      ' 1.
+      On Error Resume Next
+
+      ' Display hour-glass cursor.
+      Cursor = Cursors.WaitCursor
+      ' The header "$,*," and the Max_d and sn fields each end with a comma and no line break, so
+      ' the first record continues on the header line.
+      Print(1, "$")
+      Print(1, ",")
+      Print(1, "*")
+      Print(1, ",")
+      Print(1, Max_d5)
+      Print(1, ",")
+      Print(1, Max_d4)
+      Print(1, ",")
+      Print(1, Max_d3)
+      Print(1, ",")
+      Print(1, Max_d2)
+      Print(1, ",")
+      Print(1, Max_d1)
+      Print(1, ",")
+      Print(1, sn_1)
+      Print(1, ",")
+      Print(1, sn_2)
+      Print(1, ",")
+      Print(1, sn_3)
+      Print(1, ",")
+      Print(1, sn_4)
+      Print(1, ",")
+      Print(1, sn_5)
+      Print(1, ",")
+      Print(1, sn_6)
+      Print(1, ",")
+      Print(1, sn_7)
+      Print(1, ",")
+      Print(1, sn_8)
+      Print(1, ",")
+      Print(1, sn_9)
+      Print(1, ",")
+
+      ' Print record data to Disk File. Output sent to disk is formatted
+      ' as Comma Separated Variable (CSV) for import to any other 
+      ' spreadsheet software.
+
+      For xx = 0 To Maxrecord - 1
+         ' Every field, including the last, is followed by a comma, so each record line ends in
+         ' ",".
+         For yy = 0 To SENT_LENGTH
+            Print(1, Data(xx, yy))
+            Print(1, ",")
+         Next
+         Print(1, vbCr)
+         Print(1, vbLf)
+
+      Next
+
+      ' "$$" on its own line marks the end of the file.
+      Print(1, "$")
+      Print(1, "$")
+      Print(1, vbCr)
+      Print(1, vbLf)
+      FileClose(1)
+
+      ' Reset Mouse cursor to normal.
+      Cursor = Cursors.Arrow
+      Filesaved = 1
+      Exit Sub
+err_dataNOTSAVED:
+      On Error Resume Next
+
+      ' Reset Mouse cursor to normal.
+      Cursor = Cursors.Arrow
+      Beep()
+      file_open_error.ShowDialog()
+
+   End Sub
+
+
+   Private Sub SAVE_RAW_DATA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SAVE_RAW_DATA.Click
+      ' Nothing to save until records are loaded, that is, until Maxrecord is at least 1 and
+      ' Record is not negative.
+      If Maxrecord < 0 Then
+         Exit Sub
+      End If
+      If Maxrecord = 0 Then
+         Exit Sub
+      End If
+      If Record < 0 Then
+         Exit Sub
+      End If
+      On Error GoTo err_save_records
+
+
+      ' Set Save Dialog Box properties.
+      SaveFileDialog1.FileName = ""
+      SaveFileDialog1.Title = "Save Raw Data File to Disk in .ldf Format"
+      SaveFileDialog1.Filter = "AquaLogger Files (*.ldf)|*.ldf"
+      SaveFileDialog1.DefaultExt = "AquaLogger Files (*.ldf)|*.ldf"
+      SaveFileDialog1.AddExtension = True
+      SaveFileDialog1.FilterIndex = 2
+      SaveFileDialog1.ShowDialog()
+
+      If SaveFileDialog1.FileName = "" Then
+         Exit Sub
+      End If
+
+
+      ' Get the file name selected. This can either be standard files or
+      ' files on the network.
+      Filename = SaveFileDialog1.FileName
+      SENT_LENGTH = 320
+      FileOpen(1, Filename, OpenMode.Output, OpenAccess.Write)
+      Refresh()
+
+      ' Same error rule as in DATA_NOT_SAVED: write errors after FileOpen are skipped.
+      On Error Resume Next
+
+      ' Display hour-glass cursor.
+      Cursor = Cursors.WaitCursor
+      Print(1, "$")
+      Print(1, ",")
+      Print(1, "*")
+      Print(1, ",")
+      Print(1, Max_d5)
+      Print(1, ",")
+      Print(1, Max_d4)
+      Print(1, ",")
+      Print(1, Max_d3)
+      Print(1, ",")
+      Print(1, Max_d2)
+      Print(1, ",")
+      Print(1, Max_d1)
+      Print(1, ",")
+      Print(1, sn_1)
+      Print(1, ",")
+      Print(1, sn_2)
+      Print(1, ",")
+      Print(1, sn_3)
+      Print(1, ",")
+      Print(1, sn_4)
+      Print(1, ",")
+      Print(1, sn_5)
+      Print(1, ",")
+      Print(1, sn_6)
+      Print(1, ",")
+      Print(1, sn_7)
+      Print(1, ",")
+      Print(1, sn_8)
+      Print(1, ",")
+      Print(1, sn_9)
+      Print(1, ",")
+
+      ' Print record data to Disk File. Output sent to disk is formatted
+      ' as Comma Separated Variable (CSV) for import to any other 
+      ' spreadsheet software.
+
+      For xx = 0 To Maxrecord - 1
+         For yy = 0 To SENT_LENGTH
+            Print(1, Data(xx, yy))
+            Print(1, ",")
+         Next
+         Print(1, vbCr)
+         Print(1, vbLf)
+
+      Next
+
+      Print(1, "$")
+      Print(1, "$")
+      Print(1, vbCr)
+      Print(1, vbLf)
+      FileClose(1)
+      FILE_NAME_BOX.Text = "Raw Data File: " + Filename
+
+      Filesaved = 1
+
+      ' Reset Mouse cursor to normal.
+      Cursor = Cursors.Arrow
+      Exit Sub
+err_save_records:
+      On Error Resume Next
+
+      ' Reset Mouse cursor to normal.
+      Cursor = Cursors.Arrow
+
+      Beep()
+      file_open_error.ShowDialog()
+
+   End Sub
+
+
+   ''' <summary>
+   ''' Maps Temp1 (0 to 12) to a three-letter month. A value of 0 also sets Decade to "---". Any
+   ''' other value leaves Month as it was set for the previous record.
+   ''' </summary>
+   Private Sub Convert_Month()
+
+
+      If Temp1 = 0 Then
+         Month = "---"
+      End If
+      If Temp1 = 0 Then
+         Decade = "---"
+      End If
+      If Temp1 = 1 Then
+         Month = "Jan"
+      End If
+      If Temp1 = 2 Then
+         Month = "Feb"
+      End If
+      If Temp1 = 3 Then
+         Month = "Mar"
+      End If
+      If Temp1 = 4 Then
+         Month = "Apr"
+      End If
+      If Temp1 = 5 Then
+         Month = "May"
+      End If
+      If Temp1 = 6 Then
+         Month = "Jun"
+      End If
+      If Temp1 = 7 Then
+         Month = "Jul"
+      End If
+      If Temp1 = 8 Then
+         Month = "Aug"
+      End If
+      If Temp1 = 9 Then
+         Month = "Sep"
+      End If
+      If Temp1 = 10 Then
+         Month = "Oct"
+      End If
+      If Temp1 = 11 Then
+         Month = "Nov"
+      End If
+      If Temp1 = 12 Then
+         Month = "Dec"
+      End If
+
+
+
+   End Sub
+
+   Private Sub Fill_Checkbox()
+      CheckedListBox1.Items.Clear()
+      For Record = 0 To Maxrecord - 1
+         ' Fields 2 and 3 are the tens and units of the month. For example, "1" and "2" give 12,
+         ' which is "Dec". CSng throws on non-numeric text, and this procedure has no error
+         ' handler.
+         Temp1 = CSng(Data(Record, 2)) * 10 + CSng(Data(Record, 3))
+         ' Decade must be reset for every record, because a month of 0 overwrites it with "---".
+         Decade = "-20"
+         Convert_Month()
+         ' The label numbers records from 0001, then joins fields 0–1, "-", the month, "-20",
+         ' fields 4–5, a space, and three time pairs from fields 6–11 separated by ":".
+         CheckedListBox1.Items.Add(Format(Record + 1, "0000") + ": " + Data(CInt(Record), 0) + Data(CInt(Record), 1) + "-" + Month + Decade + Data(CInt(Record), 4) + Data(CInt(Record), 5) + " " + Data(CInt(Record), 6) + Data(CInt(Record), 7) + ":" + Data(CInt(Record), 8) + Data(CInt(Record), 9) + ":" + Data(CInt(Record), 10) + Data(CInt(Record), 11))
+      Next
+      ' Records whose field 17 is "-" start unchecked. CheckAllBox_Click applies the same rule, so
+      ' the two places must stay in step.
+      For xx = 0 To Maxrecord - 1
+         CheckedListBox1.SetItemChecked(CInt(xx), True)
+         If Data(CInt(xx), 17) = "-" Then
+            CheckedListBox1.SetItemChecked(CInt(xx), False)
+         End If
+      Next
+
+      ' These are defaults. The probe codes below only add checks, except code 9, which clears
+      ' turbidity. Codes not listed keep turbidity and depth off.
+      CheckAllBox.Checked = True
+      TURB_CHECKBOX.Checked = False
+      ORP_CheckBox.Checked = True
+      PH_CheckBox.Checked = True
+      MV_CheckBox.Checked = True
+      DO_PC_Checkbox.Checked = True
+      DO_CheckBox.Checked = True
+      EC_CheckBox.Checked = True
+      RES_CheckBox.Checked = True
+      TDS_CheckBox.Checked = True
+      SAL_CheckBox.Checked = True
+      SSG_CheckBox.Checked = True
+      Depth_CheckBox.Checked = False
+      ' Only the first record's field 145 selects the probe type.
+      If Data(0, 145) = "1" Then
+         PH_CheckBox.Checked = True
+         MV_CheckBox.Checked = True
+      End If
+
+      If Data(0, 145) = "2" Then
+         TURB_CHECKBOX.Checked = True
+      End If
+      If Data(0, 145) = "3" Then
+         DO_CheckBox.Checked = True
+         EC_CheckBox.Checked = True
+         RES_CheckBox.Checked = True
+         TDS_CheckBox.Checked = True
+         SAL_CheckBox.Checked = True
+         SSG_CheckBox.Checked = True
+      End If
+      If Data(0, 145) = "4" Then
+         PH_CheckBox.Checked = True
+         MV_CheckBox.Checked = True
+         TURB_CHECKBOX.Checked = True
+      End If
+      If Data(0, 145) = "5" Then
+         PH_CheckBox.Checked = True
+         MV_CheckBox.Checked = True
+         DO_CheckBox.Checked = True
+         EC_CheckBox.Checked = True
+         RES_CheckBox.Checked = True
+         TDS_CheckBox.Checked = True
+         SAL_CheckBox.Checked = True
+         SSG_CheckBox.Checked = True
+      End If
+      If Data(0, 145) = "6" Then
+         TURB_CHECKBOX.Checked = True
+         PH_CheckBox.Checked = True
+         MV_CheckBox.Checked = True
+         DO_CheckBox.Checked = True
+         EC_CheckBox.Checked = True
+         RES_CheckBox.Checked = True
+         TDS_CheckBox.Checked = True
+         SAL_CheckBox.Checked = True
+         SSG_CheckBox.Checked = True
+      End If
+
+      If Data(0, 145) = "7" Then
+         ORP_CheckBox.Checked = True
+         PH_CheckBox.Checked = True
+         MV_CheckBox.Checked = True
+         DO_CheckBox.Checked = True
+         EC_CheckBox.Checked = True
+         RES_CheckBox.Checked = True
+         TDS_CheckBox.Checked = True
+         SAL_CheckBox.Checked = True
+         SSG_CheckBox.Checked = True
+      End If
+
+
+      If Data(0, 145) = "8" Then
+         ORP_CheckBox.Checked = True
+         TURB_CHECKBOX.Checked = True
+         PH_CheckBox.Checked = True
+         MV_CheckBox.Checked = True
+         DO_CheckBox.Checked = True
+         EC_CheckBox.Checked = True
+         RES_CheckBox.Checked = True
+         TDS_CheckBox.Checked = True
+         SAL_CheckBox.Checked = True
+         SSG_CheckBox.Checked = True
+      End If
+
+      If Data(0, 145) = "9" Then
+         ORP_CheckBox.Checked = True
+         TURB_CHECKBOX.Checked = False
+         PH_CheckBox.Checked = True
+         MV_CheckBox.Checked = True
+         DO_CheckBox.Checked = True
+         EC_CheckBox.Checked = True
+         RES_CheckBox.Checked = True
+         TDS_CheckBox.Checked = True
+         SAL_CheckBox.Checked = True
+         SSG_CheckBox.Checked = True
+      End If
+      ' An empty probe code checks every box except ORP and depth.
+      If (Data(0, 145) = "") Then
+         TURB_CHECKBOX.Checked = True
+         PH_CheckBox.Checked = True
+         MV_CheckBox.Checked = True
+         DO_CheckBox.Checked = True
+         EC_CheckBox.Checked = True
+         RES_CheckBox.Checked = True
+         TDS_CheckBox.Checked = True
+         SAL_CheckBox.Checked = True
+         SSG_CheckBox.Checked = True
+      End If
+
+   End Sub
+
+   Private Sub CheckAllBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckAllBox.Click
+      If Maxrecord < 0 Then
+         Exit Sub
+      End If
+      If Maxrecord = 0 Then
+         Exit Sub
+      End If
+      If Record < 0 Then
+         Exit Sub
+      End If
+
+      If CheckAllBox.Checked Then
+         For xx = 0 To Maxrecord - 1
+            CheckedListBox1.SetItemChecked(CInt(xx), True)
+            If Data(CInt(xx), 17) = "-" Then
+               CheckedListBox1.SetItemChecked(CInt(xx), False)
+            End If
+         Next
+      End If
+      ' Unchecking clears every record, whatever its field 17 holds.
+      If CheckAllBox.Checked = False Then
+         For xx = 0 To Maxrecord - 1
+            CheckedListBox1.SetItemChecked(CInt(xx), False)
+         Next
+      End If
+   End Sub
+   Private Sub File_Corrupt()
+
+      ' Releases file number 1 so that a later FileOpen(1, ...) does not fail because the number
+      ' is still in use.
+      FileClose(1)
+      ' Reset Mouse cursor to normal.
+      Cursor = Cursors.Arrow
+      Beep()
+      File_Corrupt_Box.ShowDialog()
+
+   End Sub
+
+End Class
