@@ -2,17 +2,24 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Filesaved = 0 Then
             Call DATA_NOT_SAVED()
         End If
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Filesaved = 1
 
         On Error Resume Next
+        ' Sized once, to the bounds the code indexes: up to 15001 records of 321 characters.
+        ReDim Data(15000, 322), setup(13), lon(6), PROBE_VER(15000), CLEAN_FLAGS(15000)
+        ReDim temp(15000), turb(15000), baro(15000), depth(15000), ph(15000), dox(15000), dox_pc(15000)
+        ReDim sal(15000), ssg(15000), orp(15000), mv(15000), ec(15000), res(15000), tds(15000)
+        ReDim AUX1(15000), AUX2(15000), AUX3(15000), AUX4(15000), AUX5(15000), AUX6(15000), AUX7(15000)
+        ReDim AUX1_TYP(15000), AUX2_TYP(15000), AUX3_TYP(15000), AUX4_TYP(15000), AUX5_TYP(15000), AUX6_TYP(15000)
+        ReDim AUX1_UNITS(15000), AUX2_UNITS(15000), AUX3_UNITS(15000), AUX4_UNITS(15000), AUX5_UNITS(15000), AUX6_UNITS(15000)
 
     End Sub
     Private Sub UPLOAD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UPLOAD.Click

@@ -7,12 +7,6 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Neither constant is read by any converter below.
-    ''' </summary>
-    Const A As Double = 6.3758366448e6
-    Const B As Double = 6.354369181351548e6
-
-    ''' <summary>
     ''' Fields 153 to 156 are tens, units, tenths and hundredths, with the sign in 152.
     ''' "1","2","3","4" with "-" gives -12.34.
     ''' </summary>

@@ -2,8 +2,6 @@ Option Explicit On
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Const B As Double = 6354369.1813515477
-
     ''' <summary>
     ''' Decodes the third auxiliary channel of the current record. Fields 210 to 215 hold six
     ''' digits, 216 holds the decimal-place code and 217 the sensor type code. The AUX4 and AUX5

@@ -536,4 +536,40 @@ Partial Public Class Form1
         update_mem_box()
 
     End Sub
+
+    ''' <summary>
+    ''' Recomputes Memory Remaining, with the formula of Timer1_Tick, from the settings that the
+    ''' setup screen last read from the logger. Where it read none, the box keeps its text.
+    ''' </summary>
+    Private Sub update_mem_box()
+        If SETUP_SCREEN.Actual_hours.Text = "" Then Exit Sub
+        Log_hours = Val(SETUP_SCREEN.Actual_hours.Text)
+        Log_minutes = Val(SETUP_SCREEN.Actual_minutes.Text)
+        Log_event_enabled = 0
+        If SETUP_SCREEN.Actual_enabled.Text = " Enabled" Then Log_event_enabled = 1
+        Log_event_hours = Val(SETUP_SCREEN.Actual_event_hours.Text)
+        Log_event_minutes = Val(SETUP_SCREEN.Actual_event_minutes.Text)
+
+        mem_minutes = Log_minutes + (Log_hours * 60)
+        mem_sets = (24 * 60) / mem_minutes
+        event_minutes = Log_event_minutes + (Log_event_hours * 60)
+        event_sets = (24 * 60) / event_minutes
+        If Log_event_enabled = 1 And mem_minutes <> event_minutes Then
+            mem_sets = mem_sets + event_sets
+        End If
+        mem_days = Int((15000 - mem_counter) / mem_sets)
+        Mem_free_box.Text = mem_days & " Days"
+    End Sub
+
+    Private Sub Label27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label27.Click
+
+    End Sub
+
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+
+    End Sub
+
+    Private Sub ToolTip1_Popup(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PopupEventArgs) Handles ToolTip1.Popup
+
+    End Sub
 End Class
