@@ -1,0 +1,70 @@
+Imports System.Collections.Generic
+Imports System.Linq
+
+''' <summary>
+''' Answers the modal dialogs that the program opens, as a user would, from a timer that ticks
+''' inside their own message loop. A dialog with no queued answer is cancelled.
+''' </summary>
+Friend Class Dialogs
+    Implements IDisposable
+
+    Private ReadOnly ticker As New Timer With {.Interval = 50}
+    Private ReadOnly answers As New Dictionary(Of String, Queue(Of Action(Of Form)))
+    ''' <summary>The type name of each dialog, in the order they were shown.</summary>
+    Public ReadOnly Shown As New List(Of String)
+
+    Public Sub New()
+        AddHandler ticker.Tick, AddressOf Tick
+        ticker.Start()
+    End Sub
+
+    Public Sub Answer(formType As String, action As Action(Of Form))
+        If Not answers.ContainsKey(formType) Then answers(formType) = New Queue(Of Action(Of Form))
+        answers(formType).Enqueue(action)
+    End Sub
+
+    Public Shared Sub Accept(f As Form)
+        CType(f.AcceptButton, Button).PerformClick()
+    End Sub
+
+    ''' <summary>Types a path into Mono's file dialog and presses its Open or Save button.</summary>
+    Public Shared Function ChooseFile(path As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim name = AllControls(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                   name.Text = path
+                   Accept(f)
+               End Sub
+    End Function
+
+    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    Private Sub Tick(sender As Object, e As EventArgs)
+        Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        If dialog Is Nothing Then Exit Sub
+        Dim name = dialog.GetType().Name
+        Shown.Add(name)
+        If answers.ContainsKey(name) AndAlso answers(name).Count > 0 Then
+            answers(name).Dequeue()(dialog)
+        ElseIf dialog.CancelButton IsNot Nothing Then
+            CType(dialog.CancelButton, Button).PerformClick()
+        Else
+            dialog.DialogResult = DialogResult.Cancel
+        End If
+    End Sub
+
+    ''' <summary>Runs the message loop until the condition holds, or fails after the timeout.</summary>
+    Public Shared Sub PumpUntil(condition As Func(Of Boolean), Optional timeoutMs As Integer = 15000)
+        Dim watch = Diagnostics.Stopwatch.StartNew()
+        While Not condition()
+            If watch.ElapsedMilliseconds > timeoutMs Then Throw New TimeoutException("condition not met")
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ticker.Dispose()
+    End Sub
+End Class
