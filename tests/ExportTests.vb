@@ -1,0 +1,90 @@
+Imports System.IO
+Imports System.Reflection
+
+Public Class ExportTests
+
+    Private ReadOnly folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+
+    ''' <summary>A mouse click on a check box: it toggles, then raises Click.</summary>
+    Private Shared Sub Click(box As CheckBox)
+        GetType(CheckBox).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The .ldf text that the sample memory should save as.</summary>
+    Private Shared Function SampleLdf() As String
+        Dim text = "$,*,0,0,0,0,5,1,4,0,5,2,0,3,0,1,"
+        For Each record In LoggerPort.SampleRecords()
+            text &= String.Join(",", record.Select(Function(c) c.ToString())) & "," & vbCrLf
+        Next
+        Return text & "$$" & vbCrLf
+    End Function
+
+    <Fact>
+    Public Sub CheckAllUnticksThenTicksTheRecordsWithReadings()
+        Using port As New LoggerPort(), dialogs As New Dialogs()
+            Dim form = UploadTests.Upload(dialogs)
+            Dim ticked = Function() Enumerable.Range(0, 5).Select(Function(i) form.CheckedListBox1.GetItemChecked(i)).ToArray()
+
+            Click(form.CheckAllBox)
+            Assert.Equal({False, False, False, False, False}, ticked())
+            Click(form.CheckAllBox)
+            Assert.Equal({True, True, True, True, False}, ticked())
+            form.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExcelExportWritesTheTickedColumnsOfTheTickedRecords()
+        Using port As New LoggerPort(), dialogs As New Dialogs()
+            Dim form = UploadTests.Upload(dialogs)
+            form.CheckedListBox1.SelectedIndex = 0
+            form.CheckedListBox1.SetItemChecked(1, False)
+            form.PH_CheckBox.Checked = False
+            Dim file = Path.Combine(folder, "export.xls")
+            dialogs.Answer("DialogForm", Dialogs.ChooseFile(file))
+
+            form.SAVE_EXCEL.PerformClick()
+
+            Dim t = vbTab
+            Assert.Equal({"Tag	Date	Time	Temp (C)	Baro (mb)	pHmV	ORP (REDOX)	DO (%Air Sat)	DO (mg/L)	EC (uS/cm @25C)	RES (Ohms.cm)	TDS (mg/L)	SAL (PSU)	SSG (st)	NH3 (mg/L)	Ammonium (mg/L)	",
+                          "0001	14-Nov-2026	09:30:00	23.4	1013	+032.5	+0215.0	098.5	08.50	012345	000081	008024	07.12	24.8	4.56	12.34	",
+                          "0003	02-Dec-2026	10:00:00	05.2	1021	+000.0	+1034.2			002480	000403	001612	01.25	00.5		125	",
+                          "0004	15-Jan-2027	11:00:00	18.9	29.92	+015.0	+0042.0	095.0	08.01	054321	000018	035309	35.98	27.5			"},
+                         IO.File.ReadAllText(file).Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries))
+            form.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsRawDataWritesTheLdfFileAndMarksItSaved()
+        Using port As New LoggerPort(), dialogs As New Dialogs()
+            Dim form = UploadTests.Upload(dialogs)
+            Dim file = Path.Combine(folder, "raw.ldf")
+            dialogs.Answer("DialogForm", Dialogs.ChooseFile(file))
+
+            form.SAVE_RAW_DATA.PerformClick()
+
+            Assert.Equal(SampleLdf(), IO.File.ReadAllText(file))
+            Assert.Equal("Raw Data File: " & file, form.FILE_NAME_BOX.Text)
+            form.Close()
+            Assert.Equal({"Upload_Box", "DialogForm"}, dialogs.Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnsavedDataIsOfferedForSavingBeforeANewUploadAndOnClosing()
+        Using port As New LoggerPort(), dialogs As New Dialogs()
+            Dim form = UploadTests.Upload(dialogs)
+            UploadTests.Upload(dialogs)
+            Assert.Equal({"Upload_Box", "DialogForm", "Upload_Box"}, dialogs.Shown)
+
+            Dim file = Path.Combine(folder, "closing.ldf")
+            dialogs.Answer("DialogForm", Dialogs.ChooseFile(file))
+            form.Close()
+
+            Assert.Equal(SampleLdf(), IO.File.ReadAllText(file))
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
+
+End Class
