@@ -233,6 +233,102 @@ err_save_records:
 
 
    ''' <summary>
+   ''' Reads back a raw data file in the .ldf layout that SAVE_RAW_DATA_Click writes, then shows
+   ''' its records as after an upload. A file not in that layout goes to File_Corrupt.
+   ''' </summary>
+   Private Sub OPEN_FILE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OPEN_FILE.Click
+      Dim fields() As String
+      Dim first As Integer
+
+      If Filesaved = 0 Then
+         Call DATA_NOT_SAVED()
+      End If
+      On Error GoTo err_open_file
+
+      ' Set Open Dialog Box properties.
+      OpenFileDialog1.FileName = ""
+      OpenFileDialog1.Title = "Open Raw Data File in .ldf Format"
+      OpenFileDialog1.Filter = "AquaLogger Files (*.ldf)|*.ldf"
+      OpenFileDialog1.ShowDialog()
+
+      If OpenFileDialog1.FileName = "" Then
+         Exit Sub
+      End If
+
+      Filename = OpenFileDialog1.FileName
+      SENT_LENGTH = 320
+      FileOpen(1, Filename, OpenMode.Input, OpenAccess.Read)
+      Refresh()
+
+      ' From here any read or conversion failure means the file is not in the .ldf layout.
+      On Error GoTo err_file_corrupt
+
+      ' Display hour-glass cursor.
+      Cursor = Cursors.WaitCursor
+      Call Clear_all_boxes()
+      ' The header "$,*," then the five count digits and the nine serial digits, each followed by
+      ' ","; the first record continues on the header line, after these 16 fields.
+      fields = Split(LineInput(1), ",")
+      If fields(0) <> "$" Or fields(1) <> "*" Then GoTo err_file_corrupt
+      Max_d5 = fields(2)
+      Max_d4 = fields(3)
+      Max_d3 = fields(4)
+      Max_d2 = fields(5)
+      Max_d1 = fields(6)
+      sn_1 = fields(7)
+      sn_2 = fields(8)
+      sn_3 = fields(9)
+      sn_4 = fields(10)
+      sn_5 = fields(11)
+      sn_6 = fields(12)
+      sn_7 = fields(13)
+      sn_8 = fields(14)
+      sn_9 = fields(15)
+      Maxrecord = CSng(Max_d5) * 10000 + CSng(Max_d4) * 1000 + CSng(Max_d3) * 100 + CSng(Max_d2) * 10 + CSng(Max_d1)
+      first = 16
+
+      ' Each record is 321 fields, each followed by ",", so a line splits into 322 parts.
+      For xx = 0 To Maxrecord - 1
+         If xx > 0 Then fields = Split(LineInput(1), ",") : first = 0
+         If UBound(fields) <> first + SENT_LENGTH + 1 Then GoTo err_file_corrupt
+         For yy = 0 To SENT_LENGTH
+            Data(xx, yy) = fields(first + yy)
+         Next
+      Next
+
+      If LineInput(1) <> "$$" Then GoTo err_file_corrupt
+      FileClose(1)
+
+      Fill_Checkbox()
+      TextBox3.Text = " " & sn_1 & sn_2 & sn_3 & sn_4 & sn_5 & sn_6 & sn_7 & sn_8 & sn_9
+      Mem_used_box.Text = Maxrecord
+      FILE_NAME_BOX.Text = "Raw Data File: " + Filename
+      Filesaved = 1
+
+      ' Reset Mouse cursor to normal.
+      Cursor = Cursors.Arrow
+      Exit Sub
+err_file_corrupt:
+      On Error Resume Next
+      ' The records held before are partly overwritten, so none stay loaded.
+      Maxrecord = 0
+      CheckedListBox1.Items.Clear()
+      Filesaved = 1
+      Call File_Corrupt()
+      Exit Sub
+err_open_file:
+      On Error Resume Next
+
+      ' Reset Mouse cursor to normal.
+      Cursor = Cursors.Arrow
+
+      Beep()
+      file_open_error.ShowDialog()
+
+   End Sub
+
+
+   ''' <summary>
    ''' Maps Temp1 (0 to 12) to a three-letter month. A value of 0 also sets Decade to "---". Any
    ''' other value leaves Month as it was set for the previous record.
    ''' </summary>
