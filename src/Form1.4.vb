@@ -32,6 +32,77 @@ Partial Public Class Form1
         ' reports failures in the dialog or FileOpen.
         On Error Resume Next
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+        Call Print_Excel_Data()
+        ' Closing the file writes out the data. It is reached even after a write error, because of
+        ' Resume Next.
+        FileClose(1)
+        Me.Cursor = System.Windows.Forms.Cursors.Arrow : Exit Sub
+error_handler:
+        On Error Resume Next
+        ' Puts the normal cursor back before reporting that the file could not be opened.
+        Me.Cursor = System.Windows.Forms.Cursors.Arrow : Beep() :
+        file_open_error.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the ticked records as a text report: the Report Header boxes, then each ticked
+    ''' record with each ticked reading's name, unit and value. These come from the Excel export,
+    ''' printed first to the same file and read back.
+    ''' </summary>
+    Private Sub SAVE_AS_TEXT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SAVE_AS_TEXT.Click
+        Dim rows() As String
+        Dim titles() As String
+        Dim cells() As String
+
+        If Maxrecord < 0 Then Exit Sub
+        If Maxrecord = 0 Then Exit Sub
+        If Record < 0 Then Exit Sub
+        On Error GoTo error_handler
+        SaveFileDialog1.FileName = ""
+        SaveFileDialog1.Title = "Export Data as a Text Report"
+        SaveFileDialog1.Filter = "Text Files (*.txt)|*.txt"
+        SaveFileDialog1.AddExtension = True
+        SaveFileDialog1.DefaultExt = "txt"
+        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.FileName = "" Then Exit Sub
+        Filename = SaveFileDialog1.FileName
+        FileOpen(1, Filename, OpenMode.Output, OpenAccess.Write)
+        Me.Refresh()
+        On Error Resume Next
+        Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+        Call Print_Excel_Data()
+        FileClose(1)
+
+        ' Row 0 names the columns, with their units; each further row is a ticked record, and
+        ' every row ends with a tab and CR LF.
+        rows = Split(My.Computer.FileSystem.ReadAllText(Filename), vbCrLf)
+        titles = Split(rows(0), Chr(9))
+        FileOpen(1, Filename, OpenMode.Output, OpenAccess.Write)
+        PrintLine(1, "Operator: " & TextBox2.Text)
+        PrintLine(1, "Logger S/N: " & TextBox3.Text)
+        PrintLine(1, "Site name: " & TextBox4.Text)
+        For xx = 1 To UBound(rows) - 1
+            cells = Split(rows(xx), Chr(9))
+            PrintLine(1)
+            PrintLine(1, "Tag " & cells(0) & "   Date " & cells(1) & "   Time " & cells(2))
+            For yy = 3 To UBound(cells) - 1
+                PrintLine(1, "    " & titles(yy) & ": " & cells(yy))
+            Next
+        Next
+        FileClose(1)
+        Me.Cursor = System.Windows.Forms.Cursors.Arrow : Exit Sub
+error_handler:
+        On Error Resume Next
+        Me.Cursor = System.Windows.Forms.Cursors.Arrow : Beep() :
+        file_open_error.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Prints the export's header row of the ticked columns, then one row per ticked record, to
+    ''' file number 1. The text report reads these rows back for its names, units and readings.
+    ''' </summary>
+    Private Sub Print_Excel_Data()
+        On Error Resume Next
         Print(1, "Tag" & Chr(9)) ' IN COLUMN A1(TAG NUMBER)
         Print(1, "Date" & Chr(9))
         Print(1, "Time" & Chr(9))
@@ -310,15 +381,6 @@ Partial Public Class Form1
             Print(1, Chr(10))
 skip_record:
         Next
-        ' Closing the file writes out the data. It is reached even after a write error, because of
-        ' Resume Next.
-        FileClose(1)
-        Me.Cursor = System.Windows.Forms.Cursors.Arrow : Exit Sub
-error_handler:
-        On Error Resume Next
-        ' Puts the normal cursor back before reporting that the file could not be opened.
-        Me.Cursor = System.Windows.Forms.Cursors.Arrow : Beep() :
-        file_open_error.ShowDialog()
     End Sub
 
 End Class

@@ -64,7 +64,9 @@ Friend Class Dialogs
         End While
     End Sub
 
+    ''' <summary>Also disposes the main form that the test made, so that the next test starts anew.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         ticker.Dispose()
+        Drarefen.My.MyProject.Forms.Form1 = Nothing
     End Sub
 End Class

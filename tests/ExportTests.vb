@@ -29,7 +29,6 @@ Public Class ExportTests
             Assert.Equal({False, False, False, False, False}, ticked())
             Click(form.CheckAllBox)
             Assert.Equal({True, True, True, True, False}, ticked())
-            form.Dispose()
         End Using
     End Sub
 
@@ -51,7 +50,31 @@ Public Class ExportTests
                           "0003	02-Dec-2026	10:00:00	05.2	1021	+000.0	+1034.2			002480	000403	001612	01.25	00.5		125	",
                           "0004	15-Jan-2027	11:00:00	18.9	29.92	+015.0	+0042.0	095.0	08.01	054321	000018	035309	35.98	27.5			"},
                          IO.File.ReadAllText(file).Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries))
-            form.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TextReportHoldsTheHeaderAndTheTickedReadingsOfTheTickedRecords()
+        Using port As New LoggerPort(), dialogs As New Dialogs()
+            Dim form = UploadTests.Upload(dialogs)
+            form.TextBox2.Text = "A. Sampler"
+            form.TextBox4.Text = "Weir pool"
+            form.CheckedListBox1.SetItemChecked(1, False)
+            form.CheckedListBox1.SetItemChecked(3, False)
+            For Each box In {form.PH_CheckBox, form.MV_CheckBox, form.ORP_CheckBox, form.DO_PC_Checkbox, form.RES_CheckBox, form.TDS_CheckBox, form.SSG_CheckBox}
+                box.Checked = False
+            Next
+            Dim file = Path.Combine(folder, "report.txt")
+            dialogs.Answer("DialogForm", Dialogs.ChooseFile(file))
+
+            form.SAVE_AS_TEXT.PerformClick()
+
+            Assert.Equal({"Operator: A. Sampler", "Logger S/N:  140520301", "Site name: Weir pool",
+                          "", "Tag 0001   Date 14-Nov-2026   Time 09:30:00",
+                          "    Temp (C): 23.4", "    Baro (mb): 1013", "    DO (mg/L): 08.50", "    EC (uS/cm @25C): 012345", "    SAL (PSU): 07.12",
+                          "", "Tag 0003   Date 02-Dec-2026   Time 10:00:00",
+                          "    Temp (C): 05.2", "    Baro (mb): 1021", "    DO (mg/L): ", "    EC (uS/cm @25C): 002480", "    SAL (PSU): 01.25"},
+                         IO.File.ReadAllLines(file))
         End Using
     End Sub
 

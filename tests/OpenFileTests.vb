@@ -22,7 +22,6 @@ Public Class OpenFileTests
             list = form.CheckedListBox1.Items.Cast(Of String)().ToArray()
             form.CheckedListBox1.SelectedIndex = 1
             record1 = Readings(form)
-            form.Dispose()
         End Using
 
         Using dialogs As New Dialogs()

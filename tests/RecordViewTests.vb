@@ -19,7 +19,6 @@ Public Class RecordViewTests
             ' Probe version 9 carries cleaning flags where the turbidity digit was.
             Assert.False(form.GroupBox2.Enabled)
             Assert.Equal("", form.TURB_BOX.Text)
-            form.Dispose()
         End Using
     End Sub
 
@@ -42,7 +41,6 @@ Public Class RecordViewTests
                           form.EC_NOTE_BOX.Text, form.AUX1_TYPE.Text, form.AUX7_OUT.Text})
             Assert.True(form.GroupBox2.Enabled)
             Assert.False(form.CLEAN_STAT_BOX.Enabled)
-            form.Dispose()
         End Using
     End Sub
 
@@ -61,7 +59,6 @@ Public Class RecordViewTests
             ' A record with no temperature starts unticked.
             Assert.False(form.CheckedListBox1.GetItemChecked(4))
             Assert.True(form.CheckedListBox1.GetItemChecked(3))
-            form.Dispose()
         End Using
     End Sub
 

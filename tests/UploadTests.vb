@@ -28,7 +28,6 @@ Public Class UploadTests
             Assert.Equal("Raw Data File: Not Saved", form.FILE_NAME_BOX.Text)
             Assert.Equal("Upload Data From Logger", form.UPLOAD.Text)
             Assert.True(form.SAVE_EXCEL.Enabled)
-            form.Dispose()
         End Using
     End Sub
 
@@ -48,7 +47,6 @@ Public Class UploadTests
             Assert.False(form.Timer1.Enabled)
             Assert.Equal("Upload Data From Logger", form.UPLOAD.Text)
             Assert.Empty(form.CheckedListBox1.Items)
-            form.Dispose()
         End Using
     End Sub
 
@@ -60,7 +58,6 @@ Public Class UploadTests
             Assert.Equal({"Upload_Box", "Error_box"}, dialogs.Shown)
             Assert.StartsWith("Could not find AquaLogger", MyProject.Forms.Error_box.Label1.Text)
             Assert.Empty(form.CheckedListBox1.Items)
-            form.Dispose()
         End Using
     End Sub
 
@@ -97,7 +94,6 @@ Public Class UploadTests
             Assert.Equal(voltage, form.Batt_condition_box.Text)
             Assert.Equal(life, form.Est_life_box.Text)
             Assert.Equal(memory, form.Mem_free_box.Text)
-            form.Dispose()
         End Using
     End Sub
 
