@@ -206,4 +206,52 @@ ABORTIT:
 
     End Sub
 
+    Private Sub CLEAR_MEMORY_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CLEAR_MEMORY_button.Click
+        Dim PORTStr As String
+
+        ' The unsaved-data prompt comes first, as before an upload.
+        If Filesaved = 0 Then
+            Call DATA_NOT_SAVED()
+        End If
+
+        Clear_memory.ShowDialog()
+        ' Cancel ends here without touching the port.
+        If Clear_memory.DialogResult <> DialogResult.OK Then Exit Sub
+        Me.Cursor = Cursors.WaitCursor
+        ' A port that fails to open or answer simply fails the check below.
+        On Error Resume Next
+
+        CharX = ""
+        CharY = ""
+        Error_box.Label1.Text = "Could not find AquaLogger " & vbCrLf & "Ensure AquaLogger Is connected" & vbCrLf & "and the LED is on"
+
+        For Each PORTStr In My.Computer.Ports.SerialPortNames
+            SerialPort1.PortName = PORTStr
+            If SerialPort1.IsOpen = False Then
+                SerialPort1.Open()
+                ' "c" tells the logger to clear its records; it answers "$$".
+                SerialPort1.Write("c")
+                SerialPort1.ReadTimeout = 200
+                CharX = SerialPort1.ReadByte
+                CharY = SerialPort1.ReadByte
+                If CharX = "36" And CharY = "36" Then GoTo MEMORY_CLEARED
+                SerialPort1.Close()
+            End If
+        Next PORTStr
+
+        Me.Cursor = Cursors.Arrow
+        Beep()
+        Error_box.ShowDialog()
+        SerialPort1.Close()
+        Exit Sub
+
+MEMORY_CLEARED:
+        SerialPort1.Close()
+        Me.Cursor = Cursors.Arrow
+        mem_counter = 0
+        Mem_used_box.Text = 0
+        mem_clr.ShowDialog()
+
+    End Sub
+
 End Class
