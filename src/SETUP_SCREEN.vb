@@ -343,7 +343,9 @@ L2:
         ' A value outside a control's range raises an error that On Error Resume Next skips, so
         ' the control keeps its previous value. The threshold control accepts only 5 to 99.
         Log_event_amount.Value = data(12)
-        ' While CLEAN_PROBE_ENABLED is unchecked, the CLEAN_PROBE handler puts this back to 0.
+        ' While CLEAN_PROBE_ENABLED is unchecked, the CLEAN_PROBE handler puts this back to 0, so it
+        ' is ticked when the logger cleans its probe.
+        CLEAN_PROBE_ENABLED.Checked = data(11) > 0
         CLEAN_PROBE.Value = (data(11))
         Log_event_amount.Refresh() : CLEAN_PROBE.Refresh()
         Actual_clean.Text = "" : Actual_clean.Text = data(11)

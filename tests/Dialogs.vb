@@ -10,6 +10,7 @@ Friend Class Dialogs
 
     Private ReadOnly ticker As New Timer With {.Interval = 50}
     Private ReadOnly answers As New Dictionary(Of String, Queue(Of Action(Of Form)))
+    Private ReadOnly answering As New HashSet(Of Form)
     ''' <summary>The type name of each dialog, in the order they were shown.</summary>
     Public ReadOnly Shown As New List(Of String)
 
@@ -27,6 +28,14 @@ Friend Class Dialogs
         CType(f.AcceptButton, Button).PerformClick()
     End Sub
 
+    Private Shared Sub Cancel(f As Form)
+        If f.CancelButton IsNot Nothing Then
+            CType(f.CancelButton, Button).PerformClick()
+        Else
+            f.DialogResult = DialogResult.Cancel
+        End If
+    End Sub
+
     ''' <summary>Types a path into Mono's file dialog and presses its Open or Save button.</summary>
     Public Shared Function ChooseFile(path As String) As Action(Of Form)
         Return Sub(f)
@@ -40,18 +49,22 @@ Friend Class Dialogs
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
+    ''' <summary>
+    ''' Answers the newest dialog not already being answered. The answer runs from the message
+    ''' queue, not from the tick, so that a dialog it opens in turn is answered too.
+    ''' </summary>
     Private Sub Tick(sender As Object, e As EventArgs)
-        Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not answering.Contains(f))
         If dialog Is Nothing Then Exit Sub
         Dim name = dialog.GetType().Name
         Shown.Add(name)
-        If answers.ContainsKey(name) AndAlso answers(name).Count > 0 Then
-            answers(name).Dequeue()(dialog)
-        ElseIf dialog.CancelButton IsNot Nothing Then
-            CType(dialog.CancelButton, Button).PerformClick()
-        Else
-            dialog.DialogResult = DialogResult.Cancel
-        End If
+        Dim answer As Action(Of Form) = AddressOf Cancel
+        If answers.ContainsKey(name) AndAlso answers(name).Count > 0 Then answer = answers(name).Dequeue()
+        answering.Add(dialog)
+        dialog.BeginInvoke(Sub()
+                               answer(dialog)
+                               answering.Remove(dialog)
+                           End Sub)
     End Sub
 
     ''' <summary>Runs the message loop until the condition holds, or fails after the timeout.</summary>
@@ -64,9 +77,13 @@ Friend Class Dialogs
         End While
     End Sub
 
-    ''' <summary>Also disposes the main form that the test made, so that the next test starts anew.</summary>
+    ''' <summary>
+    ''' Also disposes the main form and the setup screen that the test made, so that the next test
+    ''' starts as the program does.
+    ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         ticker.Dispose()
         Drarefen.My.MyProject.Forms.Form1 = Nothing
+        Drarefen.My.MyProject.Forms.SETUP_SCREEN = Nothing
     End Sub
 End Class

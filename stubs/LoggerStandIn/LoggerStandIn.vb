@@ -30,6 +30,9 @@ Module LoggerStandIn
                     For index = 0 To 13
                         received(index) = CByte(input.ReadByte())
                     Next
+                    ' A logger with probe cleaning adds 15 to the sensor code it reports: that is
+                    ' its hardware, which the program does not send.
+                    If Settings()(8) > 14 Then received(8) = CByte(received(8) Mod 15 + 15)
                     File.WriteAllText(MemoryFile("settings.txt"), String.Join(" ", received) & vbLf)
                     Send("$$", Settings(), "$$")
                 Case "c"c
