@@ -1,5 +1,6 @@
 Imports System.Collections.Generic
 Imports System.Linq
+Imports System.Runtime.ExceptionServices
 
 ''' <summary>
 ''' Answers the modal dialogs that the program opens, as a user would, from a timer that ticks
@@ -11,6 +12,8 @@ Friend Class Dialogs
     Private ReadOnly ticker As New Timer With {.Interval = 50}
     Private ReadOnly answers As New Dictionary(Of String, Queue(Of Action(Of Form)))
     Private ReadOnly answering As New HashSet(Of Form)
+    ''' <summary>The first answer that threw: its dialog is cancelled, and the test fails with it.</summary>
+    Private failure As ExceptionDispatchInfo
     ''' <summary>The type name of each dialog, in the order they were shown.</summary>
     Public ReadOnly Shown As New List(Of String)
 
@@ -62,7 +65,12 @@ Friend Class Dialogs
         If answers.ContainsKey(name) AndAlso answers(name).Count > 0 Then answer = answers(name).Dequeue()
         answering.Add(dialog)
         dialog.BeginInvoke(Sub()
-                               answer(dialog)
+                               Try
+                                   answer(dialog)
+                               Catch ex As Exception
+                                   If failure Is Nothing Then failure = ExceptionDispatchInfo.Capture(ex)
+                                   Cancel(dialog)
+                               End Try
                                answering.Remove(dialog)
                            End Sub)
     End Sub
@@ -79,11 +87,12 @@ Friend Class Dialogs
 
     ''' <summary>
     ''' Also disposes the main form and the setup screen that the test made, so that the next test
-    ''' starts as the program does.
+    ''' starts as the program does; then throws what an answer threw.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         ticker.Dispose()
         Drarefen.My.MyProject.Forms.Form1 = Nothing
         Drarefen.My.MyProject.Forms.SETUP_SCREEN = Nothing
+        failure?.Throw()
     End Sub
 End Class

@@ -20,6 +20,15 @@ Friend Class LoggerPort
         Dim standIn = Path.Combine(Stubs, "bin", "LoggerStandIn.exe")
         socat = Process.Start(New ProcessStartInfo("socat", $"pty,raw,echo=0,link={PortName} ""EXEC:mono {standIn} {Folder}""") With {.UseShellExecute = False})
         Dialogs.PumpUntil(Function() IO.File.Exists(PortName), 10000)
+        ' socat makes the port before it starts the stand-in, and the program waits only 200 ms
+        ' for an answer: wait for the stand-in's answer to "a" ("$$", 14 settings bytes, "$$").
+        Using probe As New Ports.SerialPort(PortName, 57600) With {.ReadTimeout = 10000}
+            probe.Open()
+            probe.Write("a")
+            For count = 1 To 18
+                probe.ReadByte()
+            Next
+        End Using
     End Sub
 
     ''' <summary>Writes one of the stand-in's memory files, which it reads at each command.</summary>
