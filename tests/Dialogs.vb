@@ -93,6 +93,11 @@ Friend Class Dialogs
         ticker.Dispose()
         Drarefen.My.MyProject.Forms.Form1 = Nothing
         Drarefen.My.MyProject.Forms.SETUP_SCREEN = Nothing
+        ' Their fonts are finalized here, while nothing makes fonts: libgdiplus aborted the test
+        ' host ("double free" in GdipDeleteFont) when the finalizer thread freed them while the
+        ' next test's forms were being made.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         failure?.Throw()
     End Sub
 End Class
