@@ -197,8 +197,9 @@ error_handler:
         ' Ends the header row with the same CR LF as the data rows.
         Print(1, vbCrLf)
 
-        ' Record is the form field, not a local, so this loop overwrites it. The AUX labels at
-        ' 102-117 read its value from before the loop, and afterwards it is left at Maxrecord.
+        ' Record is the form field, not a local, so the record shown is kept and put back after
+        ' the loop; the next export takes its AUX titles from it too.
+        Dim shown As Single = Record
         For Record = 0 To Maxrecord - 1
             ' List item N stands for record N, so the list must hold at least Maxrecord items.
             If CheckedListBox1.GetItemChecked(Record) = False Then GoTo skip_record
@@ -381,6 +382,7 @@ error_handler:
             Print(1, Chr(10))
 skip_record:
         Next
+        Record = shown
     End Sub
 
 End Class

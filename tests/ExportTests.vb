@@ -79,6 +79,22 @@ Public Class ExportTests
     End Sub
 
     <Fact>
+    Public Sub AnExportKeepsTheRecordShownSoTheNextExportNamesTheAuxReadings()
+        Using port As New LoggerPort(), dialogs As New Dialogs()
+            Dim form = UploadTests.Upload(dialogs)
+            form.CheckedListBox1.SelectedIndex = 0
+            dialogs.Answer("DialogForm", Dialogs.ChooseFile(Path.Combine(folder, "first.xls")))
+            form.SAVE_EXCEL.PerformClick()
+            Dim file = Path.Combine(folder, "second.txt")
+            dialogs.Answer("DialogForm", Dialogs.ChooseFile(file))
+
+            form.SAVE_AS_TEXT.PerformClick()
+
+            Assert.Contains("    Ammonium (mg/L): 12.34", IO.File.ReadAllLines(file))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveAsRawDataWritesTheLdfFileAndMarksItSaved()
         Using port As New LoggerPort(), dialogs As New Dialogs()
             Dim form = UploadTests.Upload(dialogs)
