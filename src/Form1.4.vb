@@ -28,18 +28,21 @@ Partial Public Class Form1
         FileOpen(1, Filename, OpenMode.Output, OpenAccess.Write)
         ' Repaints the form after the dialog closes, before the export starts.
         Me.Refresh()
-        ' From here on, a failed write or conversion is skipped silently. The handler below only
-        ' reports failures in the dialog or FileOpen.
+        ' From here on, a failed write is skipped, and the check after FileClose sends it to the
+        ' handler below, which also reports failures in the dialog or FileOpen.
         On Error Resume Next
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         Call Print_Excel_Data()
         ' Closing the file writes out the data. It is reached even after a write error, because of
         ' Resume Next.
         FileClose(1)
+        If Err.Number <> 0 Then GoTo error_handler
         Me.Cursor = System.Windows.Forms.Cursors.Arrow : Exit Sub
 error_handler:
         On Error Resume Next
-        ' Puts the normal cursor back before reporting that the file could not be opened.
+        ' A close whose write failed leaves file number 1 in use; this releases it.
+        FileClose(1)
+        ' Puts the normal cursor back before reporting that the file could not be opened or written.
         Me.Cursor = System.Windows.Forms.Cursors.Arrow : Beep() :
         file_open_error.ShowDialog()
     End Sub
@@ -90,9 +93,11 @@ error_handler:
             Next
         Next
         FileClose(1)
+        If Err.Number <> 0 Then GoTo error_handler
         Me.Cursor = System.Windows.Forms.Cursors.Arrow : Exit Sub
 error_handler:
         On Error Resume Next
+        FileClose(1)
         Me.Cursor = System.Windows.Forms.Cursors.Arrow : Beep() :
         file_open_error.ShowDialog()
     End Sub

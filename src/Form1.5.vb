@@ -41,8 +41,8 @@ Partial Public Class Form1
       Refresh()
 
       ' Errors up to here, including a failed FileOpen, go to the handler. From here on a failing
-      ' statement is skipped, so the rest of the file is still written and Filesaved still becomes
-      ' 1.
+      ' statement is skipped, and the check after FileClose sends a failed write to the handler,
+      ' so Filesaved stays 0.
       On Error Resume Next
 
       ' Display hour-glass cursor.
@@ -104,6 +104,7 @@ Partial Public Class Form1
       Print(1, vbCr)
       Print(1, vbLf)
       FileClose(1)
+      If Err.Number <> 0 Then GoTo err_dataNOTSAVED
 
       ' Reset Mouse cursor to normal.
       Cursor = Cursors.Arrow
@@ -111,6 +112,8 @@ Partial Public Class Form1
       Exit Sub
 err_dataNOTSAVED:
       On Error Resume Next
+      ' A close whose write failed leaves file number 1 in use; this releases it.
+      FileClose(1)
 
       ' Reset Mouse cursor to normal.
       Cursor = Cursors.Arrow
@@ -156,7 +159,7 @@ err_dataNOTSAVED:
       FileOpen(1, Filename, OpenMode.Output, OpenAccess.Write)
       Refresh()
 
-      ' Same error rule as in DATA_NOT_SAVED: write errors after FileOpen are skipped.
+      ' Same error rule as in DATA_NOT_SAVED: a failed write goes to the handler after FileClose.
       On Error Resume Next
 
       ' Display hour-glass cursor.
@@ -213,6 +216,7 @@ err_dataNOTSAVED:
       Print(1, vbCr)
       Print(1, vbLf)
       FileClose(1)
+      If Err.Number <> 0 Then GoTo err_save_records
       FILE_NAME_BOX.Text = "Raw Data File: " + Filename
 
       Filesaved = 1
@@ -222,6 +226,7 @@ err_dataNOTSAVED:
       Exit Sub
 err_save_records:
       On Error Resume Next
+      FileClose(1)
 
       ' Reset Mouse cursor to normal.
       Cursor = Cursors.Arrow

@@ -110,6 +110,38 @@ Public Class ExportTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Types a new file's name, then makes that name lead to /dev/full, a disk that is always full,
+    ''' before the program writes to it.
+    ''' </summary>
+    Private Shared Function ChooseFullDisk(file As String) As Action(Of Form)
+        Return Sub(f)
+                   Dialogs.ChooseFile(file)(f)
+                   Process.Start("ln", $"-s /dev/full {file}").WaitForExit()
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub ARawSaveToAFullDiskFailsAndLeavesTheDataUnsaved()
+        Using port As New LoggerPort(), dialogs As New Dialogs()
+            Dim form = UploadTests.Upload(dialogs)
+            dialogs.Answer("DialogForm", ChooseFullDisk(Path.Combine(folder, "full1.ldf")))
+            form.SAVE_RAW_DATA.PerformClick()
+            Assert.Equal("Raw Data File: Not Saved", form.FILE_NAME_BOX.Text)
+
+            ' Open Raw Data File offers the unsaved data first; that save fails too, and the open
+            ' is cancelled. Closing offers it once more, and that save is whole.
+            dialogs.Answer("DialogForm", ChooseFullDisk(Path.Combine(folder, "full2.ldf")))
+            form.OPEN_FILE.PerformClick()
+            Dim file = Path.Combine(folder, "whole.ldf")
+            dialogs.Answer("DialogForm", Dialogs.ChooseFile(file))
+            form.Close()
+
+            Assert.Equal({"Upload_Box", "DialogForm", "file_open_error", "DialogForm", "file_open_error", "DialogForm", "DialogForm"}, dialogs.Shown)
+            Assert.Equal(SampleLdf(), IO.File.ReadAllText(file))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub UnsavedDataIsOfferedForSavingBeforeANewUploadAndOnClosing()
         Using port As New LoggerPort(), dialogs As New Dialogs()
