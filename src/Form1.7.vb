@@ -106,6 +106,7 @@ Partial Public Class Form1
 
         PROBE_VER(Record) = Data(Record, 145)
         AUX1(Record) = 0
+        AUX1_OUT.Text = "-----"
         AUX1_TYPE.Text = ""
         AUX1_TYP(Record) = ""
         AUX1_UNITS(Record) = ""
@@ -131,7 +132,7 @@ Partial Public Class Form1
 
 
         ' Field 164 is the decimal-place code, and "3" means no value. These early exits leave
-        ' AUX1_OUT and GroupBox10 as they were.
+        ' AUX1_OUT at "-----" and GroupBox10 as it was.
         If (Data(Record, 163) = "") Then Exit Sub
 
         If (Data(Record, 164) = "3") Then Exit Sub
@@ -169,6 +170,7 @@ Partial Public Class Form1
 
         PROBE_VER(Record) = Data(Record, 145)
         AUX2(Record) = 0
+        AUX2_OUT.Text = "-----"
         AUX2_TYPE.Text = ""
         AUX2_UNITS(Record) = ""
         AUX2_TYP(Record) = ""

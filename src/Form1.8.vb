@@ -12,6 +12,7 @@ Partial Public Class Form1
         ' Clearing first stops a record whose channel is skipped below from showing the previous
         ' record's value, name and unit.
         AUX3(Record) = 0
+        AUX3_OUT.Text = "-----"
         AUX3_TYPE.Text = ""
         AUX3_UNITS(Record) = ""
         AUX3_TYP(Record) = ""
@@ -146,6 +147,7 @@ Partial Public Class Form1
     Private Sub Convert_AUX4()
         PROBE_VER(Record) = Data(Record, 145)
         AUX4(Record) = 0
+        AUX4_OUT.Text = "-----"
         AUX4_TYPE.Text = ""
         AUX4_UNITS(Record) = ""
         AUX4_TYP(Record) = ""
@@ -268,6 +270,7 @@ Partial Public Class Form1
     Private Sub Convert_AUX5()
         PROBE_VER(Record) = Data(Record, 145)
         AUX5(Record) = 0
+        AUX5_OUT.Text = "-----"
         AUX5_TYPE.Text = ""
         AUX5_UNITS(Record) = ""
         AUX5_TYP(Record) = ""

@@ -11,6 +11,7 @@ Partial Public Class Form1
 
         ' Reset first so that every early exit below leaves a reading of 0.
         AUX6(Record) = 0
+        AUX6_OUT.Text = "-----"
         AUX6_TYPE.Text = ""
         AUX6_UNITS(Record) = ""
         AUX6_TYP(Record) = ""
@@ -161,6 +162,7 @@ Partial Public Class Form1
         PROBE_VER(Record) = (Data(Record, 145))
 
         AUX7(Record) = 0
+        AUX7_OUT.Text = "-----"
 
         If PROBE_VER(Record) <> 9 Then Exit Sub               'OLD VERSION FIRMWARE
 
@@ -190,7 +192,7 @@ Partial Public Class Form1
 
 
         ' The unit and the two decimal places are fixed here, whatever field 320 says. On an early
-        ' exit this text is not touched.
+        ' exit this text stays "-----".
         AUX7_OUT.Text = Format(AUX7(Record), "###,##0.00") & " mg/L"
 
       

@@ -95,6 +95,22 @@ Public Class ExportTests
     End Sub
 
     <Fact>
+    Public Sub AnExportLeavesNoAmmoniaReadingOnTheShownRecordThatHasNone()
+        Using port As New LoggerPort(), dialogs As New Dialogs()
+            Dim form = UploadTests.Upload(dialogs)
+            form.CheckedListBox1.SetItemChecked(0, False)
+            form.CheckedListBox1.SetItemChecked(3, False)
+            form.CheckedListBox1.SelectedIndex = 2
+            dialogs.Answer("DialogForm", Dialogs.ChooseFile(Path.Combine(folder, "last.xls")))
+
+            form.SAVE_EXCEL.PerformClick()
+
+            ' Record 0002 has an ammonia reading; 0003, shown and exported last, has none.
+            Assert.Equal("-----", form.AUX7_OUT.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveAsRawDataWritesTheLdfFileAndMarksItSaved()
         Using port As New LoggerPort(), dialogs As New Dialogs()
             Dim form = UploadTests.Upload(dialogs)
