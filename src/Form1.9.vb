@@ -219,9 +219,9 @@ Partial Public Class Form1
         temp(Record) = lon(1) + lon(2) + lon(4)
 
         ' With no point in field 18, the first three digits are read as a whole number and field
-        ' 19 is ignored: "1234" gives 123.
+        ' 19 is ignored: "1234" gives 123, and "-123" gives -12, the "-" again counting as 0.
         If (Data(Record, 18)) <> "." Then ' decimal is present in the data
-            lon(1) = Data(Record, 16)
+            If (Data(Record, 16)) <> "-" Then lon(1) = Data(Record, 16)
             lon(2) = Data(Record, 17)
             lon(3) = Data(Record, 18)
             lon(4) = Data(Record, 19)
