@@ -372,9 +372,10 @@ L2:
             Log_event_hours.Enabled = True
             Log_event_minutes.Enabled = True
             Log_event_amount.Enabled = True
-            ' Starts the event interval at half the log hours, for example 4 h gives 2 h. The
-            ' minutes start at the current lowest log minute, which is 0 or 1.
-            Log_event_hours.Value = (Log_hours.Value) / 2
+            ' Starts the event interval at half the log hours, rounded up to a whole hour, for
+            ' example 4 h gives 2 h and 1 h gives 1 h. The minutes start at the current lowest log
+            ' minute, which is 0 or 1.
+            Log_event_hours.Value = Math.Ceiling((Log_hours.Value) / 2)
             Log_event_minutes.Value = Log_minutes.Minimum
         End If
         If Log_event_enabled.Checked = False Then

@@ -28,6 +28,8 @@ Public Class SetupTests
                                                s.Log_hours.Value = 1
                                                s.Log_minutes.Value = 30
                                                s.Log_event_enabled.Checked = True
+                                               ' Half of the one log hour starts as the whole hour that the box shows.
+                                               Assert.Equal(1D, s.Log_event_hours.Value)
                                                s.Log_event_hours.Value = 0
                                                s.Log_event_minutes.Value = 10
                                                s.Log_event_amount.Value = 20
