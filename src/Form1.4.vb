@@ -20,7 +20,7 @@ Partial Public Class Form1
         SaveFileDialog1.Title = "Export Data in Tab Delimited Text Format for import into Excel"
         SaveFileDialog1.Filter = "XLS Files (*.xls)|*.xls"
         SaveFileDialog1.AddExtension = True
-        SaveFileDialog1.DefaultExt = "XLS Files (*.xls)|*.xls"
+        SaveFileDialog1.DefaultExt = "xls"
         SaveFileDialog1.FilterIndex = 2
         SaveFileDialog1.ShowDialog()
         If SaveFileDialog1.FileName = "" Then Exit Sub

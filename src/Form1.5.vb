@@ -14,7 +14,7 @@ Partial Public Class Form1
       Beep()
       SaveFileDialog1.Title = "Raw data is not saved! Save to Disk now?"
       SaveFileDialog1.Filter = "AquaLogger Files (*.ldf)|*.ldf"
-      SaveFileDialog1.DefaultExt = "AquaLogger Files (*.ldf)|*.ldf"
+      SaveFileDialog1.DefaultExt = "ldf"
       SaveFileDialog1.AddExtension = True
       SaveFileDialog1.FilterIndex = 2
 
@@ -142,7 +142,7 @@ err_dataNOTSAVED:
       SaveFileDialog1.FileName = ""
       SaveFileDialog1.Title = "Save Raw Data File to Disk in .ldf Format"
       SaveFileDialog1.Filter = "AquaLogger Files (*.ldf)|*.ldf"
-      SaveFileDialog1.DefaultExt = "AquaLogger Files (*.ldf)|*.ldf"
+      SaveFileDialog1.DefaultExt = "ldf"
       SaveFileDialog1.AddExtension = True
       SaveFileDialog1.FilterIndex = 2
       SaveFileDialog1.ShowDialog()
