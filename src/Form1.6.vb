@@ -231,7 +231,7 @@ Partial Public Class Form1
             Convert_AUX1()
 
             Temp1 = 0
-            If Not Data(Record, 166) = "-" Then Temp1 = CSng(Data(Record, 168)) * 10 + CSng(Data(Record, 169))
+            If Not Data(Record, 168) = "-" Then Temp1 = CSng(Data(Record, 168)) * 10 + CSng(Data(Record, 169))
             Decade = "-20" : Convert_Month()
             AUX1_P1.Text = Data(Record, 166) + Data(Record, 167) + "-" + Month + Decade + Data(Record, 170) + Data(Record, 171)
             If Temp1 = 0 Then AUX1_P1.Text = "-- --- --"

@@ -205,7 +205,7 @@ L3:
         If data(8) = 0 Then Actual_sensor.Text = " Temp" : logger_sensor = 0 : TEMP_BUTTON.Checked = True
         If data(8) = 1 Then Actual_sensor.Text = " Baro" : logger_sensor = 1 : BARO_BUTTON.Checked = True
         If data(8) = 2 Then Actual_sensor.Text = " Depth" : logger_sensor = 2 : DEPTH_BUTTON.Checked = True
-        If data(8) = 3 Then Actual_sensor.Text = " Turb" : logger_sensor = 4 : TURB_BUTTON.Checked = True
+        If data(8) = 3 Then Actual_sensor.Text = " Turb" : logger_sensor = 3 : TURB_BUTTON.Checked = True
         If data(8) = 4 Then Actual_sensor.Text = " pH" : logger_sensor = 4 : PH_BUTTON.Checked = True
         If data(8) = 5 Then Actual_sensor.Text = " ORP" : logger_sensor = 5 : ORP_BUTTON.Checked = True
         If data(8) = 6 Then Actual_sensor.Text = " DO" : logger_sensor = 6 : DO_BUTTON.Checked = True
@@ -329,7 +329,7 @@ L2:
         If data(8) = 0 Then Actual_sensor.Text = " Temp" : logger_sensor = 0 : TEMP_BUTTON.Checked = True
         If data(8) = 1 Then Actual_sensor.Text = " Baro" : logger_sensor = 1 : BARO_BUTTON.Checked = True
         If data(8) = 2 Then Actual_sensor.Text = " Depth" : logger_sensor = 2 : DEPTH_BUTTON.Checked = True
-        If data(8) = 3 Then Actual_sensor.Text = " Turb" : logger_sensor = 4 : TURB_BUTTON.Checked = True
+        If data(8) = 3 Then Actual_sensor.Text = " Turb" : logger_sensor = 3 : TURB_BUTTON.Checked = True
         If data(8) = 4 Then Actual_sensor.Text = " pH" : logger_sensor = 4 : PH_BUTTON.Checked = True
         If data(8) = 5 Then Actual_sensor.Text = " ORP" : logger_sensor = 5 : ORP_BUTTON.Checked = True
         If data(8) = 6 Then Actual_sensor.Text = " DO" : logger_sensor = 6 : DO_BUTTON.Checked = True
