@@ -28,8 +28,8 @@ Partial Public Class Form1
         FileOpen(1, Filename, OpenMode.Output, OpenAccess.Write)
         ' Repaints the form after the dialog closes, before the export starts.
         Me.Refresh()
-        ' From here on, a failed write is skipped, and the check after FileClose sends it to the
-        ' handler below, which also reports failures in the dialog or FileOpen.
+        ' From here on, a failed write or conversion is skipped, and the check after FileClose sends
+        ' it to the handler below, which also reports failures in the dialog or FileOpen.
         On Error Resume Next
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         Call Print_Excel_Data()
