@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' one row per ticked record. Data holds each reading as single characters, one per column
     ''' index.
     ''' </summary>
-    Private Sub SAVE_EXCEL_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SAVE_EXCEL.Click
+    Private Sub SAVE_EXCEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SAVE_EXCEL.Click
 
 
         'EXPORT DATA IN EXCEL READABLE FORMAT---------------------------------

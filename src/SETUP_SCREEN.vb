@@ -63,7 +63,7 @@ Public Class SETUP_SCREEN
     ''' logger's reply in the Existing Settings panel. The new-settings controls keep what the user
     ''' chose.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Update_button.Click
+    Private Sub Update_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Update_button.Click
         t = Logger_time.Value 'Get Value from Setup Screen
         d = Logger_date.Value 'Get Value from Setup Screen
         logger_hours = t.Hour 'hours for logger
@@ -390,7 +390,7 @@ L2:
 
     End Sub
 
-    Private Sub EC_NOTE_BOX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EC_correction.TextChanged
+    Private Sub EC_correction_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EC_correction.TextChanged
 
     End Sub
 
@@ -402,11 +402,11 @@ L2:
 
     End Sub
 
-    Private Sub Logger_time_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Logger_time.ValueChanged
+    Private Sub Logger_time_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Logger_time.ValueChanged
 
     End Sub
 
-    Private Sub Logger_date_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Logger_date.ValueChanged
+    Private Sub Logger_date_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Logger_date.ValueChanged
 
     End Sub
 
@@ -564,7 +564,7 @@ L2:
     ''' <summary>
     ''' Unless the On box is ticked, the count is forced back to 0, so clean_every is sent as 0.
     ''' </summary>
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CLEAN_PROBE.ValueChanged
+    Private Sub CLEAN_PROBE_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CLEAN_PROBE.ValueChanged
         If CLEAN_PROBE_ENABLED.Checked = False Then CLEAN_PROBE.Value = 0 : Exit Sub
 
     End Sub
@@ -594,7 +594,7 @@ L2:
         End If
     End Sub
 
-    Private Sub CLEAN_PROBE_BOX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Actual_clean.TextChanged
+    Private Sub Actual_clean_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Actual_clean.TextChanged
 
     End Sub
 
