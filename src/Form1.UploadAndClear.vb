@@ -95,7 +95,7 @@ Partial Public Class Form1
 
 ' Reached when no port answered, and also from the abort and transfer-error paths. Filesaved = 1
 ' stops an unsaved-data prompt for an empty or aborted upload.
-ERR_RETURN_TYPE:
+SHOW_ERROR:
 
         Filesaved = 1
         Me.Cursor = Cursors.Arrow
@@ -113,7 +113,7 @@ ABORTIT_ERROR:
         TextBox1.Text = ""
         TextBox1.Visible = False
         SerialPort1.Close()
-        GoTo ERR_RETURN_TYPE
+        GoTo SHOW_ERROR
 
 START_DOWNLOAD:
         ' From here on, any read or conversion failure goes to ABORTIT_ERROR instead of being
@@ -200,8 +200,8 @@ ABORTIT:
         TextBox1.Text = ""
         TextBox1.Visible = False
         SerialPort1.Close()
-        ' The abort message set above replaces the not-found text shown at ERR_RETURN_TYPE.
-        GoTo ERR_RETURN_TYPE
+        ' The abort message set above replaces the not-found text shown at SHOW_ERROR.
+        GoTo SHOW_ERROR
 
 
     End Sub

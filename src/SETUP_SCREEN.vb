@@ -88,7 +88,7 @@ Public Class SETUP_SCREEN
         CharX = "" : CharY = "" 'Incoming char variables
         Error_box.Label1.Text = "Could not find AquaLogger " & Chr(13) & Chr(10) & "Ensure AquaLogger is connected" & Chr(13) & Chr(10) & "and the LED is on"
         ' Errors from a busy or silent port are skipped, so the loop moves on to the next port
-        ' name. If the loop ends without a match, execution falls through to L0.
+        ' name. If the loop ends without a match, execution falls through to show_error.
         On Error Resume Next
         Cursor = Cursors.WaitCursor
         'Search for the com port being used in the com port
@@ -104,14 +104,14 @@ Public Class SETUP_SCREEN
                 ' answers with "$$", which is why both bytes are compared with "36".
                 CharX = (SerialPort1.ReadByte) 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
                 CharY = (SerialPort1.ReadByte)
-                If CharX = "36" And CharY = "36" Then GoTo L3 'if the special charaters are read then the communication is ok, connection found
+                If CharX = "36" And CharY = "36" Then GoTo logger_found 'if the special charaters are read then the communication is ok, connection found
                 SerialPort1.Close()
             End If
 
         Next
 
         'Send dialog box if no instruments are connected
-L0:
+show_error:
         Cursor = Cursors.Arrow
         Beep()
         Call Error_box.ShowDialog()
@@ -119,20 +119,20 @@ L0:
         Exit Sub
 
 ' Any error after the handshake lands here. It replaces the not-found text with the transfer
-' message, which L0 then shows.
-L1:
+' message, which show_error then shows.
+transfer_problem:
         On Error Resume Next
         Cursor = Cursors.Arrow
         Error_box.Label1.Text = "There was a problem with" & Chr(13) & Chr(10) & "the data transfer" & Chr(13) & Chr(10) & "Please try again"
         SerialPort1.Close()
-        GoTo L0
+        GoTo show_error
 
 ' The update frame is these 14 bytes in this fixed order, and the reply fills data(0) to data(13)
 ' in the same order. Changing the order on either side breaks the exchange.
-L3:
+logger_found:
         'Begin the data transmission
         CharX = "" : CharY = ""
-        On Error GoTo L1
+        On Error GoTo transfer_problem
         ' Each value goes out as a single character. Every field is at most 120 (hours, clean
         ' count), 99 (threshold, year) or 59, so each stays below 128 and passes through the
         ' port's default ASCII encoding as the same byte.
@@ -156,7 +156,7 @@ L3:
         'Transmission of data complete, now to read data back from logger
         CharX = (SerialPort1.ReadByte) 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
         CharY = (SerialPort1.ReadByte)  'Second byte should be the value 36 
-        If CharX <> "36" Or CharY <> "36" Then GoTo L1
+        If CharX <> "36" Or CharY <> "36" Then GoTo transfer_problem
 
         ' The reply is "$$", then 14 setting bytes, then "$$" again. A missing marker at either
         ' end is treated as a failed transfer.
@@ -167,7 +167,7 @@ L3:
         CharX = "" : CharY = ""
         CharX = (SerialPort1.ReadByte) 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
         CharY = (SerialPort1.ReadByte)  'Second byte should be the value 36 
-        If CharX <> "36" Or CharY <> "36" Then GoTo L1         'End of data reached, now display data
+        If CharX <> "36" Or CharY <> "36" Then GoTo transfer_problem         'End of data reached, now display data
 
         SerialPort1.Close()
         Cursor = Cursors.Arrow
@@ -257,28 +257,28 @@ L3:
                 SerialPort1.ReadTimeout = 200
                 CharX = (SerialPort1.ReadByte) 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
                 CharY = (SerialPort1.ReadByte)
-                If CharX = "36" And CharY = "36" Then GoTo L2 'if the special charaters are read then the communication is ok, connection found
+                If CharX = "36" And CharY = "36" Then GoTo logger_found 'if the special charaters are read then the communication is ok, connection found
                 SerialPort1.Close()
             End If
 
         Next
 
         'Send dialog box if no instruments are connected
-L0:
+show_error:
         Cursor = Cursors.Arrow
         Beep()
         Call Error_box.ShowDialog()
         SerialPort1.Close()
         Exit Sub
 
-L1:
+transfer_problem:
         On Error Resume Next
         Cursor = Cursors.Arrow
         Error_box.Label1.Text = "There was a problem with" & Chr(13) & Chr(10) & "the data transfer" & Chr(13) & Chr(10) & "Please try again"
         SerialPort1.Close()
-        GoTo L0
+        GoTo show_error
 
-L2:
+logger_found:
 
         For xx = 0 To 13
             data(xx) = SerialPort1.ReadByte 'Read data from logger
@@ -288,7 +288,7 @@ L2:
         CharY = ""
         CharX = (SerialPort1.ReadByte) 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
         CharY = (SerialPort1.ReadByte)  'Second byte should be the value 36 
-        If CharX <> "36" Or CharY <> "36" Then GoTo L1         'End of data reached, now display data
+        If CharX <> "36" Or CharY <> "36" Then GoTo transfer_problem         'End of data reached, now display data
 
         SerialPort1.Close()
         Cursor = Cursors.Arrow
