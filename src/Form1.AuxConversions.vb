@@ -108,23 +108,23 @@ Partial Public Class Form1
         ' Set only past the checks above, so it stays empty for records without a reading.
         AUX3_TYP(Record) = AUX3_TYPE.Text + " (" + AUX3_UNITS(Record) + ")"
 
-        ' Each field must convert to a number, and CSng raises an error on text that does not. lon
+        ' Each field must convert to a number, and CSng raises an error on text that does not. digit
         ' needs at least seven elements, since indexes 1 to 6 are used.
-        lon(1) = CSng(Data(Record, 210))
-        lon(2) = CSng(Data(Record, 211))
-        lon(3) = CSng(Data(Record, 212))
-        lon(4) = CSng(Data(Record, 213))
-        lon(5) = CSng(Data(Record, 214))
-        lon(6) = CSng(Data(Record, 215))
+        digit(1) = CSng(Data(Record, 210))
+        digit(2) = CSng(Data(Record, 211))
+        digit(3) = CSng(Data(Record, 212))
+        digit(4) = CSng(Data(Record, 213))
+        digit(5) = CSng(Data(Record, 214))
+        digit(6) = CSng(Data(Record, 215))
 
         ' Weights the digits by place, most significant first. Digits 0,1,2,3,4,5 give 12345.
-        lon(1) = lon(1) * 100000
-        lon(2) = lon(2) * 10000
-        lon(3) = lon(3) * 1000
-        lon(4) = lon(4) * 100
-        lon(5) = lon(5) * 10
+        digit(1) = digit(1) * 100000
+        digit(2) = digit(2) * 10000
+        digit(3) = digit(3) * 1000
+        digit(4) = digit(4) * 100
+        digit(5) = digit(5) * 10
 
-        AUX3(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5) + lon(6)
+        AUX3(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5) + digit(6)
         ' The integer form stays for any decimal code other than "1" or "2". 12345 shows with
         ' digit grouping and no decimals.
         AUX3_OUT.Text = Format(AUX3(Record), "###,##0") + " " + AUX3_UNITS(Record)
@@ -237,21 +237,21 @@ Partial Public Class Form1
         GroupBox13.Enabled = True
         AUX4_TYP(Record) = AUX4_TYPE.Text + " (" + AUX4_UNITS(Record) + ")"
 
-        lon(1) = CSng(Data(Record, 236))
-        lon(2) = CSng(Data(Record, 237))
-        lon(3) = CSng(Data(Record, 238))
-        lon(4) = CSng(Data(Record, 239))
-        lon(5) = CSng(Data(Record, 240))
-        lon(6) = CSng(Data(Record, 241))
+        digit(1) = CSng(Data(Record, 236))
+        digit(2) = CSng(Data(Record, 237))
+        digit(3) = CSng(Data(Record, 238))
+        digit(4) = CSng(Data(Record, 239))
+        digit(5) = CSng(Data(Record, 240))
+        digit(6) = CSng(Data(Record, 241))
 
         ' Place weighting as in Convert_AUX3. Digits 0,0,0,0,4,7 with code "1" give 4.7.
-        lon(1) = lon(1) * 100000
-        lon(2) = lon(2) * 10000
-        lon(3) = lon(3) * 1000
-        lon(4) = lon(4) * 100
-        lon(5) = lon(5) * 10
+        digit(1) = digit(1) * 100000
+        digit(2) = digit(2) * 10000
+        digit(3) = digit(3) * 1000
+        digit(4) = digit(4) * 100
+        digit(5) = digit(5) * 10
 
-        AUX4(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5) + lon(6)
+        AUX4(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5) + digit(6)
         AUX4_OUT.Text = Format(AUX4(Record), "###,##0") + " " + AUX4_UNITS(Record)
 
         If Data(Record, 242) = "1" Then
@@ -360,22 +360,22 @@ Partial Public Class Form1
         GroupBox14.Enabled = True
         AUX5_TYP(Record) = AUX5_TYPE.Text + " (" + AUX5_UNITS(Record) + ")"
 
-        lon(1) = CSng(Data(Record, 262))
-        lon(2) = CSng(Data(Record, 263))
-        lon(3) = CSng(Data(Record, 264))
-        lon(4) = CSng(Data(Record, 265))
-        lon(5) = CSng(Data(Record, 266))
-        lon(6) = CSng(Data(Record, 267))
+        digit(1) = CSng(Data(Record, 262))
+        digit(2) = CSng(Data(Record, 263))
+        digit(3) = CSng(Data(Record, 264))
+        digit(4) = CSng(Data(Record, 265))
+        digit(5) = CSng(Data(Record, 266))
+        digit(6) = CSng(Data(Record, 267))
 
         ' Place weighting as in Convert_AUX3. Digits 1,0,0,0,0,0 give 100000, which becomes
         ' 1000.00 with code "2".
-        lon(1) = lon(1) * 100000
-        lon(2) = lon(2) * 10000
-        lon(3) = lon(3) * 1000
-        lon(4) = lon(4) * 100
-        lon(5) = lon(5) * 10
+        digit(1) = digit(1) * 100000
+        digit(2) = digit(2) * 10000
+        digit(3) = digit(3) * 1000
+        digit(4) = digit(4) * 100
+        digit(5) = digit(5) * 10
 
-        AUX5(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5) + lon(6)
+        AUX5(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5) + digit(6)
         AUX5_OUT.Text = Format(AUX5(Record), "###,##0") + " " + AUX5_UNITS(Record)
 
         If Data(Record, 268) = "1" Then

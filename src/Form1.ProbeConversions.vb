@@ -16,16 +16,16 @@ Partial Public Class Form1
         depth(Record) = 0
         If (Data(Record, 153) = "-") Then Exit Sub
 
-        lon(1) = CSng(Data(Record, 153))
-        lon(2) = CSng(Data(Record, 154))
-        lon(3) = CSng(Data(Record, 155))
-        lon(4) = CSng(Data(Record, 156))
+        digit(1) = CSng(Data(Record, 153))
+        digit(2) = CSng(Data(Record, 154))
+        digit(3) = CSng(Data(Record, 155))
+        digit(4) = CSng(Data(Record, 156))
 
-        lon(1) = lon(1) * 10
-        lon(3) = lon(3) * 0.1
-        lon(4) = lon(4) * 0.01
+        digit(1) = digit(1) * 10
+        digit(3) = digit(3) * 0.1
+        digit(4) = digit(4) * 0.01
 
-        depth(Record) = lon(1) + lon(2) + lon(3) + lon(4)
+        depth(Record) = digit(1) + digit(2) + digit(3) + digit(4)
         If (Data(Record, 152) = "-") Then depth(Record) = depth(Record) * -1
     End Sub
     ''' <summary>
@@ -36,16 +36,16 @@ Partial Public Class Form1
 
         If (Data(Record, 21) = "-") Then Exit Sub
 
-        lon(1) = CSng(Data(Record, 21))
-        lon(2) = CSng(Data(Record, 22))
-        lon(3) = CSng(Data(Record, 23))
-        lon(4) = CSng(Data(Record, 24))
+        digit(1) = CSng(Data(Record, 21))
+        digit(2) = CSng(Data(Record, 22))
+        digit(3) = CSng(Data(Record, 23))
+        digit(4) = CSng(Data(Record, 24))
 
-        lon(1) = lon(1) * 10
-        lon(3) = lon(3) * 0.1
-        lon(4) = lon(4) * 0.01
+        digit(1) = digit(1) * 10
+        digit(3) = digit(3) * 0.1
+        digit(4) = digit(4) * 0.01
 
-        ph(Record) = lon(1) + lon(2) + lon(3) + lon(4)
+        ph(Record) = digit(1) + digit(2) + digit(3) + digit(4)
     End Sub
     ''' <summary>
     ''' Fields 82 to 86 run from thousands down to tenths, with the sign in 81. "0","1","2","3","4"
@@ -55,18 +55,18 @@ Partial Public Class Form1
         If (Data(Record, 82) = "-") Then Exit Sub
 
 
-        lon(1) = CSng(Data(Record, 82))
-        lon(2) = CSng(Data(Record, 83))
-        lon(3) = CSng(Data(Record, 84))
-        lon(4) = CSng(Data(Record, 85))
-        lon(5) = CSng(Data(Record, 86))
+        digit(1) = CSng(Data(Record, 82))
+        digit(2) = CSng(Data(Record, 83))
+        digit(3) = CSng(Data(Record, 84))
+        digit(4) = CSng(Data(Record, 85))
+        digit(5) = CSng(Data(Record, 86))
 
-        lon(1) = lon(1) * 1000
-        lon(2) = lon(2) * 100
-        lon(3) = lon(3) * 10
-        lon(5) = lon(5) * 0.1
+        digit(1) = digit(1) * 1000
+        digit(2) = digit(2) * 100
+        digit(3) = digit(3) * 10
+        digit(5) = digit(5) * 0.1
 
-        mv(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5)
+        mv(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5)
         If (Data(Record, 81) = "-") Then mv(Record) = mv(Record) * -1
 
     End Sub
@@ -80,18 +80,18 @@ Partial Public Class Form1
         ' An empty field would make CSng throw, so it is also treated as no reading.
         If (Data(Record, 140) = "") Then Exit Sub
 
-        lon(1) = CSng(Data(Record, 140))
-        lon(2) = CSng(Data(Record, 141))
-        lon(3) = CSng(Data(Record, 142))
-        lon(4) = CSng(Data(Record, 143))
-        lon(5) = CSng(Data(Record, 144))
+        digit(1) = CSng(Data(Record, 140))
+        digit(2) = CSng(Data(Record, 141))
+        digit(3) = CSng(Data(Record, 142))
+        digit(4) = CSng(Data(Record, 143))
+        digit(5) = CSng(Data(Record, 144))
 
-        lon(1) = lon(1) * 1000
-        lon(2) = lon(2) * 100
-        lon(3) = lon(3) * 10
-        lon(5) = lon(5) * 0.1
+        digit(1) = digit(1) * 1000
+        digit(2) = digit(2) * 100
+        digit(3) = digit(3) * 10
+        digit(5) = digit(5) * 0.1
 
-        orp(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5)
+        orp(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5)
         If (Data(Record, 139) = "-") Then orp(Record) = orp(Record) * -1
 
     End Sub
@@ -139,20 +139,20 @@ Partial Public Class Form1
 
         GroupBox10.Enabled = True
         ' Fields 158 to 163 are six digits, from hundred-thousands down to units.
-        lon(1) = CSng(Data(Record, 158))
-        lon(2) = CSng(Data(Record, 159))
-        lon(3) = CSng(Data(Record, 160))
-        lon(4) = CSng(Data(Record, 161))
-        lon(5) = CSng(Data(Record, 162))
-        lon(6) = CSng(Data(Record, 163))
+        digit(1) = CSng(Data(Record, 158))
+        digit(2) = CSng(Data(Record, 159))
+        digit(3) = CSng(Data(Record, 160))
+        digit(4) = CSng(Data(Record, 161))
+        digit(5) = CSng(Data(Record, 162))
+        digit(6) = CSng(Data(Record, 163))
 
-        lon(1) = lon(1) * 100000
-        lon(2) = lon(2) * 10000
-        lon(3) = lon(3) * 1000
-        lon(4) = lon(4) * 100
-        lon(5) = lon(5) * 10
+        digit(1) = digit(1) * 100000
+        digit(2) = digit(2) * 10000
+        digit(3) = digit(3) * 1000
+        digit(4) = digit(4) * 100
+        digit(5) = digit(5) * 10
 
-        AUX1(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5) + lon(6)
+        AUX1(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5) + digit(6)
         AUX1_OUT.Text = Format(AUX1(Record), "###,##0") & " " & AUX1_UNITS(Record)
 
         ' "1" and "2" move the decimal point. Digits 0,1,2,3,4,5 give 12,345, or 123.45 with "2".
@@ -198,20 +198,20 @@ Partial Public Class Form1
         If (Data(Record, 190) = "3") Then Exit Sub
 
         GroupBox11.Enabled = True
-        lon(1) = CSng(Data(Record, 184))
-        lon(2) = CSng(Data(Record, 185))
-        lon(3) = CSng(Data(Record, 186))
-        lon(4) = CSng(Data(Record, 187))
-        lon(5) = CSng(Data(Record, 188))
-        lon(6) = CSng(Data(Record, 189))
+        digit(1) = CSng(Data(Record, 184))
+        digit(2) = CSng(Data(Record, 185))
+        digit(3) = CSng(Data(Record, 186))
+        digit(4) = CSng(Data(Record, 187))
+        digit(5) = CSng(Data(Record, 188))
+        digit(6) = CSng(Data(Record, 189))
 
-        lon(1) = lon(1) * 100000
-        lon(2) = lon(2) * 10000
-        lon(3) = lon(3) * 1000
-        lon(4) = lon(4) * 100
-        lon(5) = lon(5) * 10
+        digit(1) = digit(1) * 100000
+        digit(2) = digit(2) * 10000
+        digit(3) = digit(3) * 1000
+        digit(4) = digit(4) * 100
+        digit(5) = digit(5) * 10
 
-        AUX2(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5) + lon(6)
+        AUX2(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5) + digit(6)
         AUX2_OUT.Text = Format(AUX2(Record), "###,##0") & " " & AUX2_UNITS(Record)
 
         If (Data(Record, 190) = "1") Then AUX2(Record) = AUX2(Record) / 10 : AUX2_OUT.Text = Format(AUX2(Record), "###,##0.0") & " " & AUX2_UNITS(Record)

@@ -124,20 +124,20 @@ Partial Public Class Form1
         ': COMPUTE AUX6 
         GroupBox15.Enabled = True
 
-        lon(1) = Data(Record, 288)
-        lon(2) = Data(Record, 289)
-        lon(3) = Data(Record, 290)
-        lon(4) = Data(Record, 291)
-        lon(5) = Data(Record, 292)
-        lon(6) = Data(Record, 293)
-        lon(1) = lon(1) * 100000
-        lon(2) = lon(2) * 10000
-        lon(3) = lon(3) * 1000
-        lon(4) = lon(4) * 100
-        lon(5) = lon(5) * 10
+        digit(1) = Data(Record, 288)
+        digit(2) = Data(Record, 289)
+        digit(3) = Data(Record, 290)
+        digit(4) = Data(Record, 291)
+        digit(5) = Data(Record, 292)
+        digit(6) = Data(Record, 293)
+        digit(1) = digit(1) * 100000
+        digit(2) = digit(2) * 10000
+        digit(3) = digit(3) * 1000
+        digit(4) = digit(4) * 100
+        digit(5) = digit(5) * 10
         ' The six digit fields form one number, most significant first: digits 0,1,2,3,4,5 give
         ' 12345. Field 294 then sets the decimal places, so with "1" this reads 1234.5.
-        AUX6(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5) + lon(6)
+        AUX6(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5) + digit(6)
 
         ' The whole-number text is written first and is overwritten below when field 294 is "1" or
         ' "2".
@@ -173,18 +173,18 @@ Partial Public Class Form1
         If Data(Record, 320) = "3" Then Exit Sub              ' AUX NOT CONNECTED
         ': COMPUTE AUX7 
 
-        lon(1) = Data(Record, 314)
-        lon(2) = Data(Record, 315)
-        lon(3) = Data(Record, 316)
-        lon(4) = Data(Record, 317)
-        lon(5) = Data(Record, 318)
-        lon(6) = Data(Record, 319)
-        lon(1) = lon(1) * 100000
-        lon(2) = lon(2) * 10000
-        lon(3) = lon(3) * 1000
-        lon(4) = lon(4) * 100
-        lon(5) = lon(5) * 10
-        AUX7(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5) + lon(6)
+        digit(1) = Data(Record, 314)
+        digit(2) = Data(Record, 315)
+        digit(3) = Data(Record, 316)
+        digit(4) = Data(Record, 317)
+        digit(5) = Data(Record, 318)
+        digit(6) = Data(Record, 319)
+        digit(1) = digit(1) * 100000
+        digit(2) = digit(2) * 10000
+        digit(3) = digit(3) * 1000
+        digit(4) = digit(4) * 100
+        digit(5) = digit(5) * 10
+        AUX7(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5) + digit(6)
 
 
         If (Data(Record, 320) = "1") Then AUX7(Record) = (AUX7(Record)) / 10 ' decimal
@@ -205,30 +205,30 @@ Partial Public Class Form1
         If Data(Record, 17) = "-" Then Exit Sub
 
         If Data(Record, 16) = "-" Then
-            lon(1) = 0
+            digit(1) = 0
         Else
-            lon(1) = Data(Record, 16)
+            digit(1) = Data(Record, 16)
         End If
-        lon(2) = Data(Record, 17)
-        If (Data(Record, 18)) <> "." Then lon(3) = Data(Record, 18)
-        lon(4) = Data(Record, 19)
-        lon(1) = lon(1) * 10
-        lon(4) = lon(4) * 0.1
+        digit(2) = Data(Record, 17)
+        If (Data(Record, 18)) <> "." Then digit(3) = Data(Record, 18)
+        digit(4) = Data(Record, 19)
+        digit(1) = digit(1) * 10
+        digit(4) = digit(4) * 0.1
         ' Fields 16 to 19 read as "dd.d": "23.4" gives 20 + 3 + 0.4 = 23.4. A leading "-" counts
         ' as a tens digit of 0, and the sign is applied at the end.
-        temp(Record) = lon(1) + lon(2) + lon(4)
+        temp(Record) = digit(1) + digit(2) + digit(4)
 
         ' With no point in field 18, the first three digits are read as a whole number and field
         ' 19 is ignored: "1234" gives 123, and "-123" gives -12, the "-" again counting as 0.
         If (Data(Record, 18)) <> "." Then ' decimal is present in the data
-            If (Data(Record, 16)) <> "-" Then lon(1) = Data(Record, 16)
-            lon(2) = Data(Record, 17)
-            lon(3) = Data(Record, 18)
-            lon(4) = Data(Record, 19)
+            If (Data(Record, 16)) <> "-" Then digit(1) = Data(Record, 16)
+            digit(2) = Data(Record, 17)
+            digit(3) = Data(Record, 18)
+            digit(4) = Data(Record, 19)
 
-            lon(1) = lon(1) * 100
-            lon(2) = lon(2) * 10
-            temp(Record) = lon(1) + lon(2) + lon(3)
+            digit(1) = digit(1) * 100
+            digit(2) = digit(2) * 10
+            temp(Record) = digit(1) + digit(2) + digit(3)
         End If
 
 
@@ -239,24 +239,24 @@ Partial Public Class Form1
 
     Private Sub Convert_BARO()
 
-        lon(1) = Data(Record, 77)
-        lon(2) = Data(Record, 78)
-        lon(3) = Data(Record, 79)
-        lon(4) = Data(Record, 80)
+        digit(1) = Data(Record, 77)
+        digit(2) = Data(Record, 78)
+        digit(3) = Data(Record, 79)
+        digit(4) = Data(Record, 80)
         ' Field 93 gives the decimal places: "0" reads "1013" as 1013, and "1" reads "2992" as
         ' 29.92.
         If (Data(Record, 93) = "0") Then 'decimal
-            lon(1) = lon(1) * 1000
-            lon(2) = lon(2) * 100
-            lon(3) = lon(3) * 10
+            digit(1) = digit(1) * 1000
+            digit(2) = digit(2) * 100
+            digit(3) = digit(3) * 10
 
         End If
         If (Data(Record, 93) = "1") Then 'decimal
-            lon(1) = lon(1) * 10
-            lon(3) = lon(3) * 0.1
-            lon(4) = lon(4) * 0.01
+            digit(1) = digit(1) * 10
+            digit(3) = digit(3) * 0.1
+            digit(4) = digit(4) * 0.01
         End If
-        baro(Record) = lon(1) + lon(2) + lon(3) + lon(4)
+        baro(Record) = digit(1) + digit(2) + digit(3) + digit(4)
 
     End Sub
 
@@ -264,15 +264,15 @@ Partial Public Class Form1
 
         If Data(Record, 50) = "-" Then Exit Sub
 
-        lon(1) = Data(Record, 50)
-        lon(2) = Data(Record, 51)
-        lon(3) = Data(Record, 52)
-        lon(4) = Data(Record, 53)
-        lon(1) = lon(1) * 10
-        lon(3) = lon(3) * 0.1
-        lon(4) = lon(4) * 0.01
+        digit(1) = Data(Record, 50)
+        digit(2) = Data(Record, 51)
+        digit(3) = Data(Record, 52)
+        digit(4) = Data(Record, 53)
+        digit(1) = digit(1) * 10
+        digit(3) = digit(3) * 0.1
+        digit(4) = digit(4) * 0.01
         ' The four digits carry an implied point after the second one: "0850" gives 8.50.
-        dox(Record) = lon(1) + lon(2) + lon(3) + lon(4)
+        dox(Record) = digit(1) + digit(2) + digit(3) + digit(4)
 
 
     End Sub
@@ -281,15 +281,15 @@ Partial Public Class Form1
 
         If Data(Record, 45) = "-" Then Exit Sub ' THIS MEANS THAT NO SENSOR IS PRESENT, OR DATA FORMAT IS WRONG
 
-        lon(1) = Data(Record, 45)
-        lon(2) = Data(Record, 46)
-        lon(3) = Data(Record, 47)
-        lon(4) = Data(Record, 48)
-        lon(1) = lon(1) * 100
-        lon(2) = lon(2) * 10
-        lon(4) = lon(4) * 0.1
+        digit(1) = Data(Record, 45)
+        digit(2) = Data(Record, 46)
+        digit(3) = Data(Record, 47)
+        digit(4) = Data(Record, 48)
+        digit(1) = digit(1) * 100
+        digit(2) = digit(2) * 10
+        digit(4) = digit(4) * 0.1
         ' The point is implied after the third digit: "1005" gives 100.5.
-        dox_pc(Record) = lon(1) + lon(2) + lon(3) + lon(4)
+        dox_pc(Record) = digit(1) + digit(2) + digit(3) + digit(4)
 
 
     End Sub
@@ -298,25 +298,25 @@ Partial Public Class Form1
 
         If Data(Record, 70) = "-" Then Exit Sub
 
-        lon(1) = Data(Record, 70)
-        lon(2) = Data(Record, 71)
-        lon(3) = Data(Record, 72)
-        lon(4) = Data(Record, 73)
+        digit(1) = Data(Record, 70)
+        digit(2) = Data(Record, 71)
+        digit(3) = Data(Record, 72)
+        digit(4) = Data(Record, 73)
 
         ' When field 96 is "0" the digits come from fields 66 to 69 instead. The "-" check above
         ' still looks at field 70.
         If Data(Record, 96) = "0" Then                          'decimal was 0 so shift data
-            lon(1) = Data(Record, 66)
-            lon(2) = Data(Record, 67)
-            lon(3) = Data(Record, 68)
-            lon(4) = Data(Record, 69)
+            digit(1) = Data(Record, 66)
+            digit(2) = Data(Record, 67)
+            digit(3) = Data(Record, 68)
+            digit(4) = Data(Record, 69)
         End If
 
-        lon(1) = lon(1) * 10
-        lon(3) = lon(3) * 0.1
-        lon(4) = lon(4) * 0.01
+        digit(1) = digit(1) * 10
+        digit(3) = digit(3) * 0.1
+        digit(4) = digit(4) * 0.01
         ' The point is implied after the second digit: "3512" gives 35.12.
-        sal(Record) = lon(1) + lon(2) + lon(3) + lon(4)
+        sal(Record) = digit(1) + digit(2) + digit(3) + digit(4)
 
 
     End Sub
@@ -325,13 +325,13 @@ Partial Public Class Form1
 
         If Data(Record, 74) = "-" Then Exit Sub
 
-        lon(1) = Data(Record, 74)
-        lon(2) = Data(Record, 75)
-        lon(3) = Data(Record, 76)
-        lon(1) = lon(1) * 10
-        lon(3) = lon(3) * 0.1
+        digit(1) = Data(Record, 74)
+        digit(2) = Data(Record, 75)
+        digit(3) = Data(Record, 76)
+        digit(1) = digit(1) * 10
+        digit(3) = digit(3) * 0.1
         ' The point is implied after the second digit: "248" gives 24.8.
-        ssg(Record) = lon(1) + lon(2) + lon(3)
+        ssg(Record) = digit(1) + digit(2) + digit(3)
 
 
     End Sub
@@ -340,26 +340,26 @@ Partial Public Class Form1
 
         If Data(Record, 12) = "-" Then Exit Sub
 
-        lon(1) = Data(Record, 12)
-        lon(2) = Data(Record, 13)
-        ' lon is shared scratch, so lon(3) keeps an earlier value here. The "." path below never
+        digit(1) = Data(Record, 12)
+        digit(2) = Data(Record, 13)
+        ' digit is shared scratch, so digit(3) keeps an earlier value here. The "." path below never
         ' reads it.
-        If (Data(Record, 14)) <> "." Then lon(3) = Data(Record, 14)
-        lon(4) = Data(Record, 15)
+        If (Data(Record, 14)) <> "." Then digit(3) = Data(Record, 14)
+        digit(4) = Data(Record, 15)
 
         ' When field 14 is ".", the layout is "dd.d": "12.3" gives 12.3. Otherwise the four digits
         ' form a whole number: "0123" gives 123.
         If (Data(Record, 14)) = "." Then
-            lon(1) = lon(1) * 10
-            lon(4) = lon(4) * 0.1
-            turb(Record) = lon(1) + lon(2) + lon(4)
+            digit(1) = digit(1) * 10
+            digit(4) = digit(4) * 0.1
+            turb(Record) = digit(1) + digit(2) + digit(4)
         End If
 
         If (Data(Record, 14)) <> "." Then ' decimal is present in the data
-            lon(1) = lon(1) * 1000
-            lon(2) = lon(2) * 100
-            lon(3) = lon(3) * 10
-            turb(Record) = lon(1) + lon(2) + lon(3) + lon(4)
+            digit(1) = digit(1) * 1000
+            digit(2) = digit(2) * 100
+            digit(3) = digit(3) * 10
+            turb(Record) = digit(1) + digit(2) + digit(3) + digit(4)
         End If
 
     End Sub
@@ -370,21 +370,21 @@ Partial Public Class Form1
         ' unchanged. The TDS and EC conversions behave the same way.
         If Data(Record, 87) = "-" Then Exit Sub
 
-        lon(1) = Data(Record, 87)
-        lon(2) = Data(Record, 88)
-        lon(3) = Data(Record, 89)
-        lon(4) = Data(Record, 90)
-        lon(5) = Data(Record, 91)
-        lon(6) = Data(Record, 92)
+        digit(1) = Data(Record, 87)
+        digit(2) = Data(Record, 88)
+        digit(3) = Data(Record, 89)
+        digit(4) = Data(Record, 90)
+        digit(5) = Data(Record, 91)
+        digit(6) = Data(Record, 92)
 
-        lon(1) = lon(1) * 100000
-        lon(2) = lon(2) * 10000
-        lon(3) = lon(3) * 1000
-        lon(4) = lon(4) * 100
-        lon(5) = lon(5) * 10
+        digit(1) = digit(1) * 100000
+        digit(2) = digit(2) * 10000
+        digit(3) = digit(3) * 1000
+        digit(4) = digit(4) * 100
+        digit(5) = digit(5) * 10
 
         ' Six digits make a whole number: "001234" gives 1234.
-        res(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5) + lon(6)
+        res(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5) + digit(6)
 
 
     End Sub
@@ -393,18 +393,18 @@ Partial Public Class Form1
 
         If Data(Record, 60) = "-" Then Exit Sub    ' THIS MEANS NO SENSOR IS CONNECTED OR BAD DATA FORMAT
 
-        lon(1) = Data(Record, 60)
-        lon(2) = Data(Record, 61)
-        lon(3) = Data(Record, 62)
-        lon(4) = Data(Record, 63)
-        lon(5) = Data(Record, 64)
-        lon(6) = Data(Record, 65)
-        lon(1) = lon(1) * 100000
-        lon(2) = lon(2) * 10000
-        lon(3) = lon(3) * 1000
-        lon(4) = lon(4) * 100
-        lon(5) = lon(5) * 10
-        tds(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5) + lon(6)
+        digit(1) = Data(Record, 60)
+        digit(2) = Data(Record, 61)
+        digit(3) = Data(Record, 62)
+        digit(4) = Data(Record, 63)
+        digit(5) = Data(Record, 64)
+        digit(6) = Data(Record, 65)
+        digit(1) = digit(1) * 100000
+        digit(2) = digit(2) * 10000
+        digit(3) = digit(3) * 1000
+        digit(4) = digit(4) * 100
+        digit(5) = digit(5) * 10
+        tds(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5) + digit(6)
 
     End Sub
 
@@ -412,18 +412,18 @@ Partial Public Class Form1
 
         If Data(Record, 54) = "-" Then Exit Sub
 
-        lon(1) = Data(Record, 54)
-        lon(2) = Data(Record, 55)
-        lon(3) = Data(Record, 56)
-        lon(4) = Data(Record, 57)
-        lon(5) = Data(Record, 58)
-        lon(6) = Data(Record, 59)
-        lon(1) = lon(1) * 100000
-        lon(2) = lon(2) * 10000
-        lon(3) = lon(3) * 1000
-        lon(4) = lon(4) * 100
-        lon(5) = lon(5) * 10
-        ec(Record) = lon(1) + lon(2) + lon(3) + lon(4) + lon(5) + lon(6)
+        digit(1) = Data(Record, 54)
+        digit(2) = Data(Record, 55)
+        digit(3) = Data(Record, 56)
+        digit(4) = Data(Record, 57)
+        digit(5) = Data(Record, 58)
+        digit(6) = Data(Record, 59)
+        digit(1) = digit(1) * 100000
+        digit(2) = digit(2) * 10000
+        digit(3) = digit(3) * 1000
+        digit(4) = digit(4) * 100
+        digit(5) = digit(5) * 10
+        ec(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5) + digit(6)
       
     End Sub
 

@@ -14,7 +14,7 @@ Partial Public Class Form1
 
         On Error Resume Next
         ' Sized once, to the bounds the code indexes: up to 15001 records of 321 characters.
-        ReDim Data(15000, 322), setup(13), lon(6), PROBE_VER(15000), CLEAN_FLAGS(15000)
+        ReDim Data(15000, 322), setup(13), digit(6), PROBE_VER(15000), CLEAN_FLAGS(15000)
         ReDim temp(15000), turb(15000), baro(15000), depth(15000), ph(15000), dox(15000), dox_pc(15000)
         ReDim sal(15000), ssg(15000), orp(15000), mv(15000), ec(15000), res(15000), tds(15000)
         ReDim AUX1(15000), AUX2(15000), AUX3(15000), AUX4(15000), AUX5(15000), AUX6(15000), AUX7(15000)

@@ -67,7 +67,7 @@ Partial Public Class Form1
     ''' </summary>
     Dim setdata() As Double
     Private batt_voltage, batt_cap_left, batt_cap, avg_current, log_mins, log_secs, log_batt_life, log_event_mins, clean_every_sec As Double
-    Private lon() As Double
+    Private digit() As Double
 
 
     Private avg_temp, avg_baro, avg_depth, avg_turb, avg_ph, avg_mv, avg_orp, avg_do, avg_do_pc, avg_ec, avg_res, avg_tds, avg_sal, avg_ssg, res_count As Double
