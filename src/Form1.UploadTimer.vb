@@ -22,8 +22,7 @@ Partial Public Class Form1
         ' Each tick reads one record of SENT_LENGTH + 1 bytes, because the loop bound is
         ' inclusive.
         For yy = 0 To SENT_LENGTH
-            Temp1 = Me.SerialPort1.ReadByte
-            Data(xx, yy) = Chr(Temp1)
+            Data(xx, yy) = Chr(Me.SerialPort1.ReadByte)
         Next
         xx += 1
         ' Returns until all Maxrecord records are read; the next tick continues at row xx.
