@@ -212,7 +212,7 @@ error_handler:
             Print(1, Format(Record + 1, "0000"))
             Print(1, Chr(9))
             ' Reads the digits at indexes 2 and 3 as one number, so "1" and "1" give 11.
-            Temp1 = CSng(Data(Record, 2)) * 10 + CSng(Data(Record, 3))
+            month_number = CSng(Data(Record, 2)) * 10 + CSng(Data(Record, 3))
             Decade = "-20"
             Call Convert_Month()
             ' Gives the date as day digits, "-", Month, then "-20" and two year digits (for

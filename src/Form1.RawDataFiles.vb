@@ -334,52 +334,52 @@ err_open_file:
 
 
    ''' <summary>
-   ''' Maps Temp1 (0 to 12) to a three-letter month. A value of 0 also sets Decade to "---". Any
+   ''' Maps month_number (0 to 12) to a three-letter month. A value of 0 also sets Decade to "---". Any
    ''' other value leaves Month as it was set for the previous record.
    ''' </summary>
    Private Sub Convert_Month()
 
 
-      If Temp1 = 0 Then
+      If month_number = 0 Then
          Month = "---"
       End If
-      If Temp1 = 0 Then
+      If month_number = 0 Then
          Decade = "---"
       End If
-      If Temp1 = 1 Then
+      If month_number = 1 Then
          Month = "Jan"
       End If
-      If Temp1 = 2 Then
+      If month_number = 2 Then
          Month = "Feb"
       End If
-      If Temp1 = 3 Then
+      If month_number = 3 Then
          Month = "Mar"
       End If
-      If Temp1 = 4 Then
+      If month_number = 4 Then
          Month = "Apr"
       End If
-      If Temp1 = 5 Then
+      If month_number = 5 Then
          Month = "May"
       End If
-      If Temp1 = 6 Then
+      If month_number = 6 Then
          Month = "Jun"
       End If
-      If Temp1 = 7 Then
+      If month_number = 7 Then
          Month = "Jul"
       End If
-      If Temp1 = 8 Then
+      If month_number = 8 Then
          Month = "Aug"
       End If
-      If Temp1 = 9 Then
+      If month_number = 9 Then
          Month = "Sep"
       End If
-      If Temp1 = 10 Then
+      If month_number = 10 Then
          Month = "Oct"
       End If
-      If Temp1 = 11 Then
+      If month_number = 11 Then
          Month = "Nov"
       End If
-      If Temp1 = 12 Then
+      If month_number = 12 Then
          Month = "Dec"
       End If
 
@@ -393,7 +393,7 @@ err_open_file:
          ' Fields 2 and 3 are the tens and units of the month. For example, "1" and "2" give 12,
          ' which is "Dec". CSng throws on non-numeric text, and this procedure has no error
          ' handler.
-         Temp1 = CSng(Data(Record, 2)) * 10 + CSng(Data(Record, 3))
+         month_number = CSng(Data(Record, 2)) * 10 + CSng(Data(Record, 3))
          ' Decade must be reset for every record, because a month of 0 overwrites it with "---".
          Decade = "-20"
          Convert_Month()

@@ -52,26 +52,26 @@ Partial Public Class Form1
         If Not Data(Record, 145) = 9 Then
             GroupBox2.Enabled = True
             TURB_BOX.Text = Data(Record, 12) + Data(Record, 13) + Data(Record, 14) + Data(Record, 15) + " NTU"
-            Temp1 = 0
+            month_number = 0
             ' The month is stored as two digit columns: tens × 10 + units, so "1" and "2" give 12.
             ' A "-" in the tens column, or a month of zero, shows the "-- --- --" placeholder. Any
             ' other non-digit makes CSng throw, and the fields after this point are not updated.
-            If Not Data(Record, 129) = "-" Then Temp1 = CSng(Data(Record, 129)) * 10 + CSng(Data(Record, 130))
+            If Not Data(Record, 129) = "-" Then month_number = CSng(Data(Record, 129)) * 10 + CSng(Data(Record, 130))
             Decade = "-20" : Convert_Month()
             ' The date text is the day digits, "-", Month, Decade, then the two year digits. For
             ' example, day "05" and year "23" give "05-" + Month + "-2023".
             TURB_ZERO_CAL_DATE_BOX.Text = Data(Record, 127) + Data(Record, 128) + "-" + Month + Decade + Data(Record, 131) + Data(Record, 132)
             ' These If lines run in order and the last match wins. A "-" in column 12 blanks the
             ' date even after the placeholder has been set.
-            If Temp1 = 0 Then TURB_ZERO_CAL_DATE_BOX.Text = "-- --- --"
+            If month_number = 0 Then TURB_ZERO_CAL_DATE_BOX.Text = "-- --- --"
             If Data(Record, 12) = "-" Then TURB_ZERO_CAL_DATE_BOX.Text = ""
 
 
-            Temp1 = 0
-            If Not Data(Record, 135) = "-" Then Temp1 = CSng(Data(Record, 135)) * 10 + CSng(Data(Record, 136))
+            month_number = 0
+            If Not Data(Record, 135) = "-" Then month_number = CSng(Data(Record, 135)) * 10 + CSng(Data(Record, 136))
             Decade = "-20" : Convert_Month()
             TURB_RANGE_CAL_DATE_BOX.Text = Data(Record, 133) + Data(Record, 134) + "-" + Month + Decade + Data(Record, 137) + Data(Record, 138)
-            If Temp1 = 0 Then TURB_RANGE_CAL_DATE_BOX.Text = "-- --- --"
+            If month_number = 0 Then TURB_RANGE_CAL_DATE_BOX.Text = "-- --- --"
             If Data(Record, 12) = "-" Then TURB_RANGE_CAL_DATE_BOX.Text = ""
         End If
         ' The decimal point goes after the first two digits, so "0","7","0","0" gives "07.00" with
@@ -89,11 +89,11 @@ Partial Public Class Form1
         If Not Data(Record, 140) = "-" Then Convert_ORP() : ORP_BOX.Text = Format(orp(Record), "#,##0.0") + " mV"
         If Data(Record, 140) = "-" Then ORP_BOX.Text = ""
 
-        Temp1 = 0
-        If Not Data(Record, 148) = "-" Then Temp1 = CSng(Data(Record, 148)) * 10 + CSng(Data(Record, 149))
+        month_number = 0
+        If Not Data(Record, 148) = "-" Then month_number = CSng(Data(Record, 148)) * 10 + CSng(Data(Record, 149))
         Decade = "-20" : Convert_Month()
         ORP_CAL_BOX.Text = Data(Record, 146) + Data(Record, 147) + "-" + Month + Decade + Data(Record, 150) + Data(Record, 151)
-        If Temp1 = 0 Then ORP_CAL_BOX.Text = "-- --- --"
+        If month_number = 0 Then ORP_CAL_BOX.Text = "-- --- --"
         If Data(Record, 140) = "-" Then ORP_CAL_BOX.Text = ""
 
         PROBE_VER(Record) = Data(Record, 145)
@@ -121,36 +121,36 @@ Partial Public Class Form1
         ' empty.
         If CLEAN_FLAGS(Record) = 6 And Not Data(Record, 15) = "-" Then CLEAN_STAT_BOX.Text = " FAIL, LOW BATT"
 
-        Temp1 = 0
-        If Not Data(Record, 105) = "-" Then Temp1 = CSng(Data(Record, 105)) * 10 + CSng(Data(Record, 106))
+        month_number = 0
+        If Not Data(Record, 105) = "-" Then month_number = CSng(Data(Record, 105)) * 10 + CSng(Data(Record, 106))
         Decade = "-20" : Convert_Month()
         PH7_CAL_BOX.Text = Data(Record, 103) + Data(Record, 104) + "-" + Month + Decade + Data(Record, 107) + Data(Record, 108)
-        If Temp1 = 0 Then PH7_CAL_BOX.Text = "-- --- --"
+        If month_number = 0 Then PH7_CAL_BOX.Text = "-- --- --"
         If Data(Record, 21) = "-" Then PH7_CAL_BOX.Text = ""
 
 
-        Temp1 = 0
-        If Not Data(Record, 99) = "-" Then Temp1 = CSng(Data(Record, 99)) * 10 + CSng(Data(Record, 100))
+        month_number = 0
+        If Not Data(Record, 99) = "-" Then month_number = CSng(Data(Record, 99)) * 10 + CSng(Data(Record, 100))
         Decade = "-20" : Convert_Month()
         PH4_CAL_BOX.Text = Data(Record, 97) + Data(Record, 98) + "-" + Month + Decade + Data(Record, 101) + Data(Record, 102)
-        If Temp1 = 0 Then PH4_CAL_BOX.Text = "-- --- --"
+        If month_number = 0 Then PH4_CAL_BOX.Text = "-- --- --"
         If Data(Record, 21) = "-" Then PH4_CAL_BOX.Text = ""
 
         DO_BOX.Text = Data(Record, 50) + Data(Record, 51) + "." + Data(Record, 52) + Data(Record, 53) + " mg/L"
         DO_PC_BOX.Text = Data(Record, 45) + Data(Record, 46) + Data(Record, 47) + "." + Data(Record, 48) + " %"
 
-        Temp1 = 0
-        If Not Data(Record, 111) = "-" Then Temp1 = CSng(Data(Record, 111)) * 10 + CSng(Data(Record, 112))
+        month_number = 0
+        If Not Data(Record, 111) = "-" Then month_number = CSng(Data(Record, 111)) * 10 + CSng(Data(Record, 112))
         Decade = "-20" : Convert_Month()
         DO_ZERO_CAL_BOX.Text = Data(Record, 109) + Data(Record, 110) + "-" + Month + Decade + Data(Record, 113) + Data(Record, 114)
-        If Temp1 = 0 Then DO_ZERO_CAL_BOX.Text = "-- --- --"
+        If month_number = 0 Then DO_ZERO_CAL_BOX.Text = "-- --- --"
         If Data(Record, 50) = "-" Then DO_ZERO_CAL_BOX.Text = ""
 
-        Temp1 = 0
-        If Not Data(Record, 117) = "-" Then Temp1 = CSng(Data(Record, 117)) * 10 + CSng(Data(Record, 118))
+        month_number = 0
+        If Not Data(Record, 117) = "-" Then month_number = CSng(Data(Record, 117)) * 10 + CSng(Data(Record, 118))
         Decade = "-20" : Convert_Month()
         DO_CAL_100_BOX.Text = Data(Record, 115) + Data(Record, 116) + "-" + Month + Decade + Data(Record, 119) + Data(Record, 120)
-        If Temp1 = 0 Then DO_CAL_100_BOX.Text = "-- --- --"
+        If month_number = 0 Then DO_CAL_100_BOX.Text = "-- --- --"
         If Data(Record, 50) = "-" Then DO_CAL_100_BOX.Text = ""
 
         EC_BOX.Text = Data(Record, 54) + Data(Record, 55) + Data(Record, 56) + Data(Record, 57) + Data(Record, 58) + Data(Record, 59) + " uS/cm"
@@ -165,11 +165,11 @@ Partial Public Class Form1
             If ec(Record) = 0 Then RES_BOX.Text = "----"
         End If
 
-        Temp1 = 0
-        If Not Data(Record, 123) = "-" Then Temp1 = CSng(Data(Record, 123)) * 10 + CSng(Data(Record, 124))
+        month_number = 0
+        If Not Data(Record, 123) = "-" Then month_number = CSng(Data(Record, 123)) * 10 + CSng(Data(Record, 124))
         Decade = "-20" : Convert_Month()
         EC_CAL_BOX.Text = Data(Record, 121) + Data(Record, 122) + "-" + Month + Decade + Data(Record, 125) + Data(Record, 126)
-        If Temp1 = 0 Then EC_CAL_BOX.Text = "-- --- --"
+        If month_number = 0 Then EC_CAL_BOX.Text = "-- --- --"
         If Data(Record, 55) = "-" Then EC_CAL_BOX.Text = ""
 
         ' Column 95 gives the conductivity temperature reference. Codes outside 0–2 leave the note
@@ -230,24 +230,24 @@ Partial Public Class Form1
             AUX1_OUT.Text = "-----"
             Convert_AUX1()
 
-            Temp1 = 0
-            If Not Data(Record, 168) = "-" Then Temp1 = CSng(Data(Record, 168)) * 10 + CSng(Data(Record, 169))
+            month_number = 0
+            If Not Data(Record, 168) = "-" Then month_number = CSng(Data(Record, 168)) * 10 + CSng(Data(Record, 169))
             Decade = "-20" : Convert_Month()
             AUX1_P1.Text = Data(Record, 166) + Data(Record, 167) + "-" + Month + Decade + Data(Record, 170) + Data(Record, 171)
-            If Temp1 = 0 Then AUX1_P1.Text = "-- --- --"
+            If month_number = 0 Then AUX1_P1.Text = "-- --- --"
 
-            Temp1 = 0
-            If Not Data(Record, 174) = "-" Then Temp1 = CSng(Data(Record, 174)) * 10 + CSng(Data(Record, 175))
+            month_number = 0
+            If Not Data(Record, 174) = "-" Then month_number = CSng(Data(Record, 174)) * 10 + CSng(Data(Record, 175))
             Decade = "-20" : Convert_Month()
             AUX1_P2.Text = Data(Record, 172) + Data(Record, 173) + "-" + Month + Decade + Data(Record, 176) + Data(Record, 177)
-            If Temp1 = 0 Then AUX1_P2.Text = "-- --- --"
+            If month_number = 0 Then AUX1_P2.Text = "-- --- --"
 
 
-            Temp1 = 0
-            If Not Data(Record, 180) = "-" Then Temp1 = CSng(Data(Record, 180)) * 10 + CSng(Data(Record, 181))
+            month_number = 0
+            If Not Data(Record, 180) = "-" Then month_number = CSng(Data(Record, 180)) * 10 + CSng(Data(Record, 181))
             Decade = "-20" : Convert_Month()
             AUX1_P3.Text = Data(Record, 178) + Data(Record, 179) + "-" + Month + Decade + Data(Record, 182) + Data(Record, 183)
-            If Temp1 = 0 Then AUX1_P3.Text = "-- --- --"
+            If month_number = 0 Then AUX1_P3.Text = "-- --- --"
 
         End If
 
@@ -274,25 +274,25 @@ Partial Public Class Form1
             AUX2_OUT.Text = "-----"
             Convert_AUX2()
 
-            Temp1 = 0
-            If Not Data(Record, 194) = "-" Then Temp1 = CSng(Data(Record, 194)) * 10 + CSng(Data(Record, 195))
+            month_number = 0
+            If Not Data(Record, 194) = "-" Then month_number = CSng(Data(Record, 194)) * 10 + CSng(Data(Record, 195))
             Decade = "-20" : Convert_Month()
             AUX2_P1.Text = Data(Record, 192) + Data(Record, 193) + "-" + Month + Decade + Data(Record, 196) + Data(Record, 197)
-            If Temp1 = 0 Then AUX2_P1.Text = "-- --- --"
+            If month_number = 0 Then AUX2_P1.Text = "-- --- --"
 
 
-            Temp1 = 0
-            If Not Data(Record, 200) = "-" Then Temp1 = CSng(Data(Record, 200)) * 10 + CSng(Data(Record, 201))
+            month_number = 0
+            If Not Data(Record, 200) = "-" Then month_number = CSng(Data(Record, 200)) * 10 + CSng(Data(Record, 201))
             Decade = "-20" : Convert_Month()
             AUX2_P2.Text = Data(Record, 198) + Data(Record, 199) + "-" + Month + Decade + Data(Record, 202) + Data(Record, 203)
-            If Temp1 = 0 Then AUX2_P2.Text = "-- --- --"
+            If month_number = 0 Then AUX2_P2.Text = "-- --- --"
 
 
-            Temp1 = 0
-            If Not Data(Record, 206) = "-" Then Temp1 = CSng(Data(Record, 206)) * 10 + CSng(Data(Record, 207))
+            month_number = 0
+            If Not Data(Record, 206) = "-" Then month_number = CSng(Data(Record, 206)) * 10 + CSng(Data(Record, 207))
             Decade = "-20" : Convert_Month()
             AUX2_P3.Text = Data(Record, 204) + Data(Record, 205) + "-" + Month + Decade + Data(Record, 208) + Data(Record, 209)
-            If Temp1 = 0 Then AUX2_P3.Text = "-- --- --"
+            If month_number = 0 Then AUX2_P3.Text = "-- --- --"
 
         End If
 
@@ -318,24 +318,24 @@ Partial Public Class Form1
         Else
             AUX3_OUT.Text = "-----"
             Convert_AUX3()
-            Temp1 = 0
-            If Not Data(Record, 220) = "-" Then Temp1 = CSng(Data(Record, 220)) * 10 + CSng(Data(Record, 221))
+            month_number = 0
+            If Not Data(Record, 220) = "-" Then month_number = CSng(Data(Record, 220)) * 10 + CSng(Data(Record, 221))
             Decade = "-20" : Convert_Month()
             AUX3_P1.Text = Data(Record, 218) + Data(Record, 219) + "-" + Month + Decade + Data(Record, 222) + Data(Record, 223)
-            If Temp1 = 0 Then AUX3_P1.Text = "-- --- --"
+            If month_number = 0 Then AUX3_P1.Text = "-- --- --"
 
-            Temp1 = 0
-            If Not Data(Record, 226) = "-" Then Temp1 = CSng(Data(Record, 226)) * 10 + CSng(Data(Record, 227))
+            month_number = 0
+            If Not Data(Record, 226) = "-" Then month_number = CSng(Data(Record, 226)) * 10 + CSng(Data(Record, 227))
             Decade = "-20" : Convert_Month()
             AUX3_P2.Text = Data(Record, 224) + Data(Record, 225) + "-" + Month + Decade + Data(Record, 228) + Data(Record, 229)
-            If Temp1 = 0 Then AUX3_P2.Text = "-- --- --"
+            If month_number = 0 Then AUX3_P2.Text = "-- --- --"
 
 
-            Temp1 = 0
-            If Not Data(Record, 232) = "-" Then Temp1 = CSng(Data(Record, 232)) * 10 + CSng(Data(Record, 233))
+            month_number = 0
+            If Not Data(Record, 232) = "-" Then month_number = CSng(Data(Record, 232)) * 10 + CSng(Data(Record, 233))
             Decade = "-20" : Convert_Month()
             AUX3_P3.Text = Data(Record, 230) + Data(Record, 231) + "-" + Month + Decade + Data(Record, 234) + Data(Record, 235)
-            If Temp1 = 0 Then AUX3_P3.Text = "-- --- --"
+            If month_number = 0 Then AUX3_P3.Text = "-- --- --"
 
 
         End If
@@ -363,25 +363,25 @@ Partial Public Class Form1
             AUX4_OUT.Text = "-----"
             Convert_AUX4()
 
-            Temp1 = 0
-            If Not Data(Record, 246) = "-" Then Temp1 = CSng(Data(Record, 246)) * 10 + CSng(Data(Record, 247))
+            month_number = 0
+            If Not Data(Record, 246) = "-" Then month_number = CSng(Data(Record, 246)) * 10 + CSng(Data(Record, 247))
             Decade = "-20" : Convert_Month()
             AUX4_P1.Text = Data(Record, 244) + Data(Record, 245) + "-" + Month + Decade + Data(Record, 248) + Data(Record, 249)
-            If Temp1 = 0 Then AUX4_P1.Text = "-- --- --"
+            If month_number = 0 Then AUX4_P1.Text = "-- --- --"
 
 
-            Temp1 = 0
-            If Not Data(Record, 252) = "-" Then Temp1 = CSng(Data(Record, 252)) * 10 + CSng(Data(Record, 253))
+            month_number = 0
+            If Not Data(Record, 252) = "-" Then month_number = CSng(Data(Record, 252)) * 10 + CSng(Data(Record, 253))
             Decade = "-20" : Convert_Month()
             AUX4_P2.Text = Data(Record, 250) + Data(Record, 251) + "-" + Month + Decade + Data(Record, 254) + Data(Record, 255)
-            If Temp1 = 0 Then AUX4_P2.Text = "-- --- --"
+            If month_number = 0 Then AUX4_P2.Text = "-- --- --"
 
 
-            Temp1 = 0
-            If Not Data(Record, 258) = "-" Then Temp1 = CSng(Data(Record, 258)) * 10 + CSng(Data(Record, 259))
+            month_number = 0
+            If Not Data(Record, 258) = "-" Then month_number = CSng(Data(Record, 258)) * 10 + CSng(Data(Record, 259))
             Decade = "-20" : Convert_Month()
             AUX4_P3.Text = Data(Record, 256) + Data(Record, 257) + "-" + Month + Decade + Data(Record, 260) + Data(Record, 261)
-            If Temp1 = 0 Then AUX4_P3.Text = "-- --- --"
+            If month_number = 0 Then AUX4_P3.Text = "-- --- --"
 
 
         End If
@@ -410,25 +410,25 @@ Partial Public Class Form1
             AUX5_OUT.Text = "-----"
             Convert_AUX5()
 
-            Temp1 = 0
-            If Not Data(Record, 272) = "-" Then Temp1 = CSng(Data(Record, 272)) * 10 + CSng(Data(Record, 273))
+            month_number = 0
+            If Not Data(Record, 272) = "-" Then month_number = CSng(Data(Record, 272)) * 10 + CSng(Data(Record, 273))
             Decade = "-20" : Convert_Month()
             AUX5_P1.Text = Data(Record, 270) + Data(Record, 271) + "-" + Month + Decade + Data(Record, 274) + Data(Record, 275)
-            If Temp1 = 0 Then AUX5_P1.Text = "-- --- --"
+            If month_number = 0 Then AUX5_P1.Text = "-- --- --"
 
 
-            Temp1 = 0
-            If Not Data(Record, 278) = "-" Then Temp1 = CSng(Data(Record, 278)) * 10 + CSng(Data(Record, 279))
+            month_number = 0
+            If Not Data(Record, 278) = "-" Then month_number = CSng(Data(Record, 278)) * 10 + CSng(Data(Record, 279))
             Decade = "-20" : Convert_Month()
             AUX5_P2.Text = Data(Record, 276) + Data(Record, 277) + "-" + Month + Decade + Data(Record, 280) + Data(Record, 281)
-            If Temp1 = 0 Then AUX5_P2.Text = "-- --- --"
+            If month_number = 0 Then AUX5_P2.Text = "-- --- --"
 
 
-            Temp1 = 0
-            If Not Data(Record, 284) = "-" Then Temp1 = CSng(Data(Record, 284)) * 10 + CSng(Data(Record, 285))
+            month_number = 0
+            If Not Data(Record, 284) = "-" Then month_number = CSng(Data(Record, 284)) * 10 + CSng(Data(Record, 285))
             Decade = "-20" : Convert_Month()
             AUX5_P3.Text = Data(Record, 282) + Data(Record, 283) + "-" + Month + Decade + Data(Record, 286) + Data(Record, 287)
-            If Temp1 = 0 Then AUX5_P3.Text = "-- --- --"
+            If month_number = 0 Then AUX5_P3.Text = "-- --- --"
 
 
         End If
@@ -457,24 +457,24 @@ Partial Public Class Form1
             AUX6_OUT.Text = "-----"
             Convert_AUX6()
 
-            Temp1 = 0
-            If Not Data(Record, 298) = "-" Then Temp1 = CSng(Data(Record, 298)) * 10 + CSng(Data(Record, 299))
+            month_number = 0
+            If Not Data(Record, 298) = "-" Then month_number = CSng(Data(Record, 298)) * 10 + CSng(Data(Record, 299))
             Decade = "-20" : Convert_Month()
             AUX6_P1.Text = Data(Record, 296) + Data(Record, 297) + "-" + Month + Decade + Data(Record, 300) + Data(Record, 301)
-            If Temp1 = 0 Then AUX6_P1.Text = "-- --- --"
+            If month_number = 0 Then AUX6_P1.Text = "-- --- --"
 
 
-            Temp1 = 0
-            If Not Data(Record, 304) = "-" Then Temp1 = CSng(Data(Record, 304)) * 10 + CSng(Data(Record, 305))
+            month_number = 0
+            If Not Data(Record, 304) = "-" Then month_number = CSng(Data(Record, 304)) * 10 + CSng(Data(Record, 305))
             Decade = "-20" : Convert_Month()
             AUX6_P2.Text = Data(Record, 302) + Data(Record, 303) + "-" + Month + Decade + Data(Record, 306) + Data(Record, 307)
-            If Temp1 = 0 Then AUX6_P2.Text = "-- --- --"
+            If month_number = 0 Then AUX6_P2.Text = "-- --- --"
 
-            Temp1 = 0
-            If Not Data(Record, 310) = "-" Then Temp1 = CSng(Data(Record, 310)) * 10 + CSng(Data(Record, 311))
+            month_number = 0
+            If Not Data(Record, 310) = "-" Then month_number = CSng(Data(Record, 310)) * 10 + CSng(Data(Record, 311))
             Decade = "-20" : Convert_Month()
             AUX6_P3.Text = Data(Record, 308) + Data(Record, 309) + "-" + Month + Decade + Data(Record, 312) + Data(Record, 313)
-            If Temp1 = 0 Then AUX6_P3.Text = "-- --- --"
+            If month_number = 0 Then AUX6_P3.Text = "-- --- --"
 
         End If
 

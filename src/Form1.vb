@@ -129,7 +129,7 @@ Partial Public Class Form1
     ''' DateAndTime.Month.
     ''' </summary>
     Dim Year, Day, Month As String
-    Dim Temp1 As Double
+    Dim month_number As Double
     Dim Temp2 As Double
     Dim Temp3 As Double
     Dim Record As Single
