@@ -213,11 +213,11 @@ error_handler:
             Print(1, Chr(9))
             ' Reads the digits at indexes 2 and 3 as one number, so "1" and "1" give 11.
             month_number = CSng(Data(Record, 2)) * 10 + CSng(Data(Record, 3))
-            Decade = "-20"
+            Century = "-20"
             Call Convert_Month()
             ' Gives the date as day digits, "-", Month, then "-20" and two year digits (for
             ' example 23 becomes 2023). A tab follows, then the time as hh:mm:ss.
-            text_out = Data(Record, 0) & Data(Record, 1) & "-" & Month & Decade & Data(Record, 4) & Data(Record, 5) & Chr(9) & Data(Record, 6) & Data(Record, 7) & ":" & Data(Record, 8) & Data(Record, 9) & ":" & Data(Record, 10) & Data(Record, 11)
+            text_out = Data(Record, 0) & Data(Record, 1) & "-" & Month & Century & Data(Record, 4) & Data(Record, 5) & Chr(9) & Data(Record, 6) & Data(Record, 7) & ":" & Data(Record, 8) & Data(Record, 9) & ":" & Data(Record, 10) & Data(Record, 11)
             Print(1, text_out)
             Print(1, Chr(9))
 

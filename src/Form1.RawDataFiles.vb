@@ -334,7 +334,7 @@ err_open_file:
 
 
    ''' <summary>
-   ''' Maps month_number (0 to 12) to a three-letter month. A value of 0 also sets Decade to "---". Any
+   ''' Maps month_number (0 to 12) to a three-letter month. A value of 0 also sets Century to "---". Any
    ''' other value leaves Month as it was set for the previous record.
    ''' </summary>
    Private Sub Convert_Month()
@@ -344,7 +344,7 @@ err_open_file:
          Month = "---"
       End If
       If month_number = 0 Then
-         Decade = "---"
+         Century = "---"
       End If
       If month_number = 1 Then
          Month = "Jan"
@@ -394,12 +394,12 @@ err_open_file:
          ' which is "Dec". CSng throws on non-numeric text, and this procedure has no error
          ' handler.
          month_number = CSng(Data(Record, 2)) * 10 + CSng(Data(Record, 3))
-         ' Decade must be reset for every record, because a month of 0 overwrites it with "---".
-         Decade = "-20"
+         ' Century must be reset for every record, because a month of 0 overwrites it with "---".
+         Century = "-20"
          Convert_Month()
          ' The label numbers records from 0001, then joins fields 0–1, "-", the month, "-20",
          ' fields 4–5, a space, and three time pairs from fields 6–11 separated by ":".
-         CheckedListBox1.Items.Add(Format(Record + 1, "0000") + ": " + Data(CInt(Record), 0) + Data(CInt(Record), 1) + "-" + Month + Decade + Data(CInt(Record), 4) + Data(CInt(Record), 5) + " " + Data(CInt(Record), 6) + Data(CInt(Record), 7) + ":" + Data(CInt(Record), 8) + Data(CInt(Record), 9) + ":" + Data(CInt(Record), 10) + Data(CInt(Record), 11))
+         CheckedListBox1.Items.Add(Format(Record + 1, "0000") + ": " + Data(CInt(Record), 0) + Data(CInt(Record), 1) + "-" + Month + Century + Data(CInt(Record), 4) + Data(CInt(Record), 5) + " " + Data(CInt(Record), 6) + Data(CInt(Record), 7) + ":" + Data(CInt(Record), 8) + Data(CInt(Record), 9) + ":" + Data(CInt(Record), 10) + Data(CInt(Record), 11))
       Next
       ' Records whose field 17 is "-" start unchecked. CheckAllBox_Click applies the same rule, so
       ' the two places must stay in step.

@@ -57,10 +57,10 @@ Partial Public Class Form1
             ' A "-" in the tens column, or a month of zero, shows the "-- --- --" placeholder. Any
             ' other non-digit makes CSng throw, and the fields after this point are not updated.
             If Not Data(Record, 129) = "-" Then month_number = CSng(Data(Record, 129)) * 10 + CSng(Data(Record, 130))
-            Decade = "-20" : Convert_Month()
-            ' The date text is the day digits, "-", Month, Decade, then the two year digits. For
+            Century = "-20" : Convert_Month()
+            ' The date text is the day digits, "-", Month, Century, then the two year digits. For
             ' example, day "05" and year "23" give "05-" + Month + "-2023".
-            TURB_ZERO_CAL_DATE_BOX.Text = Data(Record, 127) + Data(Record, 128) + "-" + Month + Decade + Data(Record, 131) + Data(Record, 132)
+            TURB_ZERO_CAL_DATE_BOX.Text = Data(Record, 127) + Data(Record, 128) + "-" + Month + Century + Data(Record, 131) + Data(Record, 132)
             ' These If lines run in order and the last match wins. A "-" in column 12 blanks the
             ' date even after the placeholder has been set.
             If month_number = 0 Then TURB_ZERO_CAL_DATE_BOX.Text = "-- --- --"
@@ -69,8 +69,8 @@ Partial Public Class Form1
 
             month_number = 0
             If Not Data(Record, 135) = "-" Then month_number = CSng(Data(Record, 135)) * 10 + CSng(Data(Record, 136))
-            Decade = "-20" : Convert_Month()
-            TURB_RANGE_CAL_DATE_BOX.Text = Data(Record, 133) + Data(Record, 134) + "-" + Month + Decade + Data(Record, 137) + Data(Record, 138)
+            Century = "-20" : Convert_Month()
+            TURB_RANGE_CAL_DATE_BOX.Text = Data(Record, 133) + Data(Record, 134) + "-" + Month + Century + Data(Record, 137) + Data(Record, 138)
             If month_number = 0 Then TURB_RANGE_CAL_DATE_BOX.Text = "-- --- --"
             If Data(Record, 12) = "-" Then TURB_RANGE_CAL_DATE_BOX.Text = ""
         End If
@@ -91,8 +91,8 @@ Partial Public Class Form1
 
         month_number = 0
         If Not Data(Record, 148) = "-" Then month_number = CSng(Data(Record, 148)) * 10 + CSng(Data(Record, 149))
-        Decade = "-20" : Convert_Month()
-        ORP_CAL_BOX.Text = Data(Record, 146) + Data(Record, 147) + "-" + Month + Decade + Data(Record, 150) + Data(Record, 151)
+        Century = "-20" : Convert_Month()
+        ORP_CAL_BOX.Text = Data(Record, 146) + Data(Record, 147) + "-" + Month + Century + Data(Record, 150) + Data(Record, 151)
         If month_number = 0 Then ORP_CAL_BOX.Text = "-- --- --"
         If Data(Record, 140) = "-" Then ORP_CAL_BOX.Text = ""
 
@@ -123,16 +123,16 @@ Partial Public Class Form1
 
         month_number = 0
         If Not Data(Record, 105) = "-" Then month_number = CSng(Data(Record, 105)) * 10 + CSng(Data(Record, 106))
-        Decade = "-20" : Convert_Month()
-        PH7_CAL_BOX.Text = Data(Record, 103) + Data(Record, 104) + "-" + Month + Decade + Data(Record, 107) + Data(Record, 108)
+        Century = "-20" : Convert_Month()
+        PH7_CAL_BOX.Text = Data(Record, 103) + Data(Record, 104) + "-" + Month + Century + Data(Record, 107) + Data(Record, 108)
         If month_number = 0 Then PH7_CAL_BOX.Text = "-- --- --"
         If Data(Record, 21) = "-" Then PH7_CAL_BOX.Text = ""
 
 
         month_number = 0
         If Not Data(Record, 99) = "-" Then month_number = CSng(Data(Record, 99)) * 10 + CSng(Data(Record, 100))
-        Decade = "-20" : Convert_Month()
-        PH4_CAL_BOX.Text = Data(Record, 97) + Data(Record, 98) + "-" + Month + Decade + Data(Record, 101) + Data(Record, 102)
+        Century = "-20" : Convert_Month()
+        PH4_CAL_BOX.Text = Data(Record, 97) + Data(Record, 98) + "-" + Month + Century + Data(Record, 101) + Data(Record, 102)
         If month_number = 0 Then PH4_CAL_BOX.Text = "-- --- --"
         If Data(Record, 21) = "-" Then PH4_CAL_BOX.Text = ""
 
@@ -141,15 +141,15 @@ Partial Public Class Form1
 
         month_number = 0
         If Not Data(Record, 111) = "-" Then month_number = CSng(Data(Record, 111)) * 10 + CSng(Data(Record, 112))
-        Decade = "-20" : Convert_Month()
-        DO_ZERO_CAL_BOX.Text = Data(Record, 109) + Data(Record, 110) + "-" + Month + Decade + Data(Record, 113) + Data(Record, 114)
+        Century = "-20" : Convert_Month()
+        DO_ZERO_CAL_BOX.Text = Data(Record, 109) + Data(Record, 110) + "-" + Month + Century + Data(Record, 113) + Data(Record, 114)
         If month_number = 0 Then DO_ZERO_CAL_BOX.Text = "-- --- --"
         If Data(Record, 50) = "-" Then DO_ZERO_CAL_BOX.Text = ""
 
         month_number = 0
         If Not Data(Record, 117) = "-" Then month_number = CSng(Data(Record, 117)) * 10 + CSng(Data(Record, 118))
-        Decade = "-20" : Convert_Month()
-        DO_CAL_100_BOX.Text = Data(Record, 115) + Data(Record, 116) + "-" + Month + Decade + Data(Record, 119) + Data(Record, 120)
+        Century = "-20" : Convert_Month()
+        DO_CAL_100_BOX.Text = Data(Record, 115) + Data(Record, 116) + "-" + Month + Century + Data(Record, 119) + Data(Record, 120)
         If month_number = 0 Then DO_CAL_100_BOX.Text = "-- --- --"
         If Data(Record, 50) = "-" Then DO_CAL_100_BOX.Text = ""
 
@@ -167,8 +167,8 @@ Partial Public Class Form1
 
         month_number = 0
         If Not Data(Record, 123) = "-" Then month_number = CSng(Data(Record, 123)) * 10 + CSng(Data(Record, 124))
-        Decade = "-20" : Convert_Month()
-        EC_CAL_BOX.Text = Data(Record, 121) + Data(Record, 122) + "-" + Month + Decade + Data(Record, 125) + Data(Record, 126)
+        Century = "-20" : Convert_Month()
+        EC_CAL_BOX.Text = Data(Record, 121) + Data(Record, 122) + "-" + Month + Century + Data(Record, 125) + Data(Record, 126)
         If month_number = 0 Then EC_CAL_BOX.Text = "-- --- --"
         If Data(Record, 55) = "-" Then EC_CAL_BOX.Text = ""
 
@@ -232,21 +232,21 @@ Partial Public Class Form1
 
             month_number = 0
             If Not Data(Record, 168) = "-" Then month_number = CSng(Data(Record, 168)) * 10 + CSng(Data(Record, 169))
-            Decade = "-20" : Convert_Month()
-            AUX1_P1.Text = Data(Record, 166) + Data(Record, 167) + "-" + Month + Decade + Data(Record, 170) + Data(Record, 171)
+            Century = "-20" : Convert_Month()
+            AUX1_P1.Text = Data(Record, 166) + Data(Record, 167) + "-" + Month + Century + Data(Record, 170) + Data(Record, 171)
             If month_number = 0 Then AUX1_P1.Text = "-- --- --"
 
             month_number = 0
             If Not Data(Record, 174) = "-" Then month_number = CSng(Data(Record, 174)) * 10 + CSng(Data(Record, 175))
-            Decade = "-20" : Convert_Month()
-            AUX1_P2.Text = Data(Record, 172) + Data(Record, 173) + "-" + Month + Decade + Data(Record, 176) + Data(Record, 177)
+            Century = "-20" : Convert_Month()
+            AUX1_P2.Text = Data(Record, 172) + Data(Record, 173) + "-" + Month + Century + Data(Record, 176) + Data(Record, 177)
             If month_number = 0 Then AUX1_P2.Text = "-- --- --"
 
 
             month_number = 0
             If Not Data(Record, 180) = "-" Then month_number = CSng(Data(Record, 180)) * 10 + CSng(Data(Record, 181))
-            Decade = "-20" : Convert_Month()
-            AUX1_P3.Text = Data(Record, 178) + Data(Record, 179) + "-" + Month + Decade + Data(Record, 182) + Data(Record, 183)
+            Century = "-20" : Convert_Month()
+            AUX1_P3.Text = Data(Record, 178) + Data(Record, 179) + "-" + Month + Century + Data(Record, 182) + Data(Record, 183)
             If month_number = 0 Then AUX1_P3.Text = "-- --- --"
 
         End If
@@ -276,22 +276,22 @@ Partial Public Class Form1
 
             month_number = 0
             If Not Data(Record, 194) = "-" Then month_number = CSng(Data(Record, 194)) * 10 + CSng(Data(Record, 195))
-            Decade = "-20" : Convert_Month()
-            AUX2_P1.Text = Data(Record, 192) + Data(Record, 193) + "-" + Month + Decade + Data(Record, 196) + Data(Record, 197)
+            Century = "-20" : Convert_Month()
+            AUX2_P1.Text = Data(Record, 192) + Data(Record, 193) + "-" + Month + Century + Data(Record, 196) + Data(Record, 197)
             If month_number = 0 Then AUX2_P1.Text = "-- --- --"
 
 
             month_number = 0
             If Not Data(Record, 200) = "-" Then month_number = CSng(Data(Record, 200)) * 10 + CSng(Data(Record, 201))
-            Decade = "-20" : Convert_Month()
-            AUX2_P2.Text = Data(Record, 198) + Data(Record, 199) + "-" + Month + Decade + Data(Record, 202) + Data(Record, 203)
+            Century = "-20" : Convert_Month()
+            AUX2_P2.Text = Data(Record, 198) + Data(Record, 199) + "-" + Month + Century + Data(Record, 202) + Data(Record, 203)
             If month_number = 0 Then AUX2_P2.Text = "-- --- --"
 
 
             month_number = 0
             If Not Data(Record, 206) = "-" Then month_number = CSng(Data(Record, 206)) * 10 + CSng(Data(Record, 207))
-            Decade = "-20" : Convert_Month()
-            AUX2_P3.Text = Data(Record, 204) + Data(Record, 205) + "-" + Month + Decade + Data(Record, 208) + Data(Record, 209)
+            Century = "-20" : Convert_Month()
+            AUX2_P3.Text = Data(Record, 204) + Data(Record, 205) + "-" + Month + Century + Data(Record, 208) + Data(Record, 209)
             If month_number = 0 Then AUX2_P3.Text = "-- --- --"
 
         End If
@@ -320,21 +320,21 @@ Partial Public Class Form1
             Convert_AUX3()
             month_number = 0
             If Not Data(Record, 220) = "-" Then month_number = CSng(Data(Record, 220)) * 10 + CSng(Data(Record, 221))
-            Decade = "-20" : Convert_Month()
-            AUX3_P1.Text = Data(Record, 218) + Data(Record, 219) + "-" + Month + Decade + Data(Record, 222) + Data(Record, 223)
+            Century = "-20" : Convert_Month()
+            AUX3_P1.Text = Data(Record, 218) + Data(Record, 219) + "-" + Month + Century + Data(Record, 222) + Data(Record, 223)
             If month_number = 0 Then AUX3_P1.Text = "-- --- --"
 
             month_number = 0
             If Not Data(Record, 226) = "-" Then month_number = CSng(Data(Record, 226)) * 10 + CSng(Data(Record, 227))
-            Decade = "-20" : Convert_Month()
-            AUX3_P2.Text = Data(Record, 224) + Data(Record, 225) + "-" + Month + Decade + Data(Record, 228) + Data(Record, 229)
+            Century = "-20" : Convert_Month()
+            AUX3_P2.Text = Data(Record, 224) + Data(Record, 225) + "-" + Month + Century + Data(Record, 228) + Data(Record, 229)
             If month_number = 0 Then AUX3_P2.Text = "-- --- --"
 
 
             month_number = 0
             If Not Data(Record, 232) = "-" Then month_number = CSng(Data(Record, 232)) * 10 + CSng(Data(Record, 233))
-            Decade = "-20" : Convert_Month()
-            AUX3_P3.Text = Data(Record, 230) + Data(Record, 231) + "-" + Month + Decade + Data(Record, 234) + Data(Record, 235)
+            Century = "-20" : Convert_Month()
+            AUX3_P3.Text = Data(Record, 230) + Data(Record, 231) + "-" + Month + Century + Data(Record, 234) + Data(Record, 235)
             If month_number = 0 Then AUX3_P3.Text = "-- --- --"
 
 
@@ -365,22 +365,22 @@ Partial Public Class Form1
 
             month_number = 0
             If Not Data(Record, 246) = "-" Then month_number = CSng(Data(Record, 246)) * 10 + CSng(Data(Record, 247))
-            Decade = "-20" : Convert_Month()
-            AUX4_P1.Text = Data(Record, 244) + Data(Record, 245) + "-" + Month + Decade + Data(Record, 248) + Data(Record, 249)
+            Century = "-20" : Convert_Month()
+            AUX4_P1.Text = Data(Record, 244) + Data(Record, 245) + "-" + Month + Century + Data(Record, 248) + Data(Record, 249)
             If month_number = 0 Then AUX4_P1.Text = "-- --- --"
 
 
             month_number = 0
             If Not Data(Record, 252) = "-" Then month_number = CSng(Data(Record, 252)) * 10 + CSng(Data(Record, 253))
-            Decade = "-20" : Convert_Month()
-            AUX4_P2.Text = Data(Record, 250) + Data(Record, 251) + "-" + Month + Decade + Data(Record, 254) + Data(Record, 255)
+            Century = "-20" : Convert_Month()
+            AUX4_P2.Text = Data(Record, 250) + Data(Record, 251) + "-" + Month + Century + Data(Record, 254) + Data(Record, 255)
             If month_number = 0 Then AUX4_P2.Text = "-- --- --"
 
 
             month_number = 0
             If Not Data(Record, 258) = "-" Then month_number = CSng(Data(Record, 258)) * 10 + CSng(Data(Record, 259))
-            Decade = "-20" : Convert_Month()
-            AUX4_P3.Text = Data(Record, 256) + Data(Record, 257) + "-" + Month + Decade + Data(Record, 260) + Data(Record, 261)
+            Century = "-20" : Convert_Month()
+            AUX4_P3.Text = Data(Record, 256) + Data(Record, 257) + "-" + Month + Century + Data(Record, 260) + Data(Record, 261)
             If month_number = 0 Then AUX4_P3.Text = "-- --- --"
 
 
@@ -412,22 +412,22 @@ Partial Public Class Form1
 
             month_number = 0
             If Not Data(Record, 272) = "-" Then month_number = CSng(Data(Record, 272)) * 10 + CSng(Data(Record, 273))
-            Decade = "-20" : Convert_Month()
-            AUX5_P1.Text = Data(Record, 270) + Data(Record, 271) + "-" + Month + Decade + Data(Record, 274) + Data(Record, 275)
+            Century = "-20" : Convert_Month()
+            AUX5_P1.Text = Data(Record, 270) + Data(Record, 271) + "-" + Month + Century + Data(Record, 274) + Data(Record, 275)
             If month_number = 0 Then AUX5_P1.Text = "-- --- --"
 
 
             month_number = 0
             If Not Data(Record, 278) = "-" Then month_number = CSng(Data(Record, 278)) * 10 + CSng(Data(Record, 279))
-            Decade = "-20" : Convert_Month()
-            AUX5_P2.Text = Data(Record, 276) + Data(Record, 277) + "-" + Month + Decade + Data(Record, 280) + Data(Record, 281)
+            Century = "-20" : Convert_Month()
+            AUX5_P2.Text = Data(Record, 276) + Data(Record, 277) + "-" + Month + Century + Data(Record, 280) + Data(Record, 281)
             If month_number = 0 Then AUX5_P2.Text = "-- --- --"
 
 
             month_number = 0
             If Not Data(Record, 284) = "-" Then month_number = CSng(Data(Record, 284)) * 10 + CSng(Data(Record, 285))
-            Decade = "-20" : Convert_Month()
-            AUX5_P3.Text = Data(Record, 282) + Data(Record, 283) + "-" + Month + Decade + Data(Record, 286) + Data(Record, 287)
+            Century = "-20" : Convert_Month()
+            AUX5_P3.Text = Data(Record, 282) + Data(Record, 283) + "-" + Month + Century + Data(Record, 286) + Data(Record, 287)
             If month_number = 0 Then AUX5_P3.Text = "-- --- --"
 
 
@@ -459,21 +459,21 @@ Partial Public Class Form1
 
             month_number = 0
             If Not Data(Record, 298) = "-" Then month_number = CSng(Data(Record, 298)) * 10 + CSng(Data(Record, 299))
-            Decade = "-20" : Convert_Month()
-            AUX6_P1.Text = Data(Record, 296) + Data(Record, 297) + "-" + Month + Decade + Data(Record, 300) + Data(Record, 301)
+            Century = "-20" : Convert_Month()
+            AUX6_P1.Text = Data(Record, 296) + Data(Record, 297) + "-" + Month + Century + Data(Record, 300) + Data(Record, 301)
             If month_number = 0 Then AUX6_P1.Text = "-- --- --"
 
 
             month_number = 0
             If Not Data(Record, 304) = "-" Then month_number = CSng(Data(Record, 304)) * 10 + CSng(Data(Record, 305))
-            Decade = "-20" : Convert_Month()
-            AUX6_P2.Text = Data(Record, 302) + Data(Record, 303) + "-" + Month + Decade + Data(Record, 306) + Data(Record, 307)
+            Century = "-20" : Convert_Month()
+            AUX6_P2.Text = Data(Record, 302) + Data(Record, 303) + "-" + Month + Century + Data(Record, 306) + Data(Record, 307)
             If month_number = 0 Then AUX6_P2.Text = "-- --- --"
 
             month_number = 0
             If Not Data(Record, 310) = "-" Then month_number = CSng(Data(Record, 310)) * 10 + CSng(Data(Record, 311))
-            Decade = "-20" : Convert_Month()
-            AUX6_P3.Text = Data(Record, 308) + Data(Record, 309) + "-" + Month + Decade + Data(Record, 312) + Data(Record, 313)
+            Century = "-20" : Convert_Month()
+            AUX6_P3.Text = Data(Record, 308) + Data(Record, 309) + "-" + Month + Century + Data(Record, 312) + Data(Record, 313)
             If month_number = 0 Then AUX6_P3.Text = "-- --- --"
 
         End If

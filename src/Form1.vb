@@ -102,7 +102,7 @@ Partial Public Class Form1
     Private TOTAL_MEM As Integer
     Private SENT_LENGTH As Integer
 
-    Private Decade, sp As String
+    Private Century, sp As String
     Private com_port As Integer
     Private temp_record As Integer
     Private text_out, text_in As String
