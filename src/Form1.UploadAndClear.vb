@@ -36,11 +36,9 @@ Partial Public Class Form1
         End If
 
         Upload_Box.ShowDialog()
-        text_out = Upload_Box.DialogResult
-        ' DialogResult.Cancel (2) ends here without touching the port. OK (1) goes on to the port
-        ' scan.
-        If text_out = 2 Then Exit Sub
-        If text_out = 1 Then Upload_Box.Hide()
+        ' Cancel ends here without touching the port. OK goes on to the port scan.
+        If Upload_Box.DialogResult = DialogResult.Cancel Then Exit Sub
+        If Upload_Box.DialogResult = DialogResult.OK Then Upload_Box.Hide()
         Me.Refresh()
         Me.Cursor = Cursors.WaitCursor
         Call Clear_all_boxes()
