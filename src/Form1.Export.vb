@@ -79,13 +79,13 @@ error_handler:
         ' Row 0 names the columns, with their units; each further row is a ticked record, and
         ' every row ends with a tab and CR LF.
         rows = Split(My.Computer.FileSystem.ReadAllText(Filename), vbCrLf)
-        titles = Split(rows(0), Chr(9))
+        titles = Split(rows(0), vbTab)
         FileOpen(1, Filename, OpenMode.Output, OpenAccess.Write)
         PrintLine(1, "Operator: " & TextBox2.Text)
         PrintLine(1, "Logger S/N: " & TextBox3.Text)
         PrintLine(1, "Site name: " & TextBox4.Text)
         For xx = 1 To UBound(rows) - 1
-            cells = Split(rows(xx), Chr(9))
+            cells = Split(rows(xx), vbTab)
             PrintLine(1)
             PrintLine(1, "Tag " & cells(0) & "   Date " & cells(1) & "   Time " & cells(2))
             For yy = 3 To UBound(cells) - 1
@@ -108,96 +108,96 @@ error_handler:
     ''' </summary>
     Private Sub Print_Excel_Data()
         On Error Resume Next
-        Print(1, "Tag" & Chr(9)) ' IN COLUMN A1(TAG NUMBER)
-        Print(1, "Date" & Chr(9))
-        Print(1, "Time" & Chr(9))
+        Print(1, "Tag" & vbTab) ' IN COLUMN A1(TAG NUMBER)
+        Print(1, "Date" & vbTab)
+        Print(1, "Time" & vbTab)
         ' The header cells must stay in the same order as the data cells in the loop, or the
         ' values land under the wrong titles.
         If TEMP_CheckBox.Checked = True Then
             ' Units come from record 0 and head the column for every record.
-            Print(1, "Temp (" & Data(0, 20) & ")" & Chr(9))
+            Print(1, "Temp (" & Data(0, 20) & ")" & vbTab)
         End If
 
         If BARO_CheckBox.Checked = True Then
             Print(1, "Baro (")
-            If Data(0, 93) = "0" Then Print(1, "mb)" & Chr(9))
-            If Data(0, 93) = "1" Then Print(1, "inHg)" & Chr(9))
+            If Data(0, 93) = "0" Then Print(1, "mb)" & vbTab)
+            If Data(0, 93) = "1" Then Print(1, "inHg)" & vbTab)
         End If
 
         If Depth_CheckBox.Checked = True Then
-            Print(1, "Depth (" & Data(0, 157) & ")" & Chr(9))
+            Print(1, "Depth (" & Data(0, 157) & ")" & vbTab)
         End If
 
 
         If TURB_CHECKBOX.Checked = True Then
-            Print(1, "Turb (NTU)" & Chr(9))
+            Print(1, "Turb (NTU)" & vbTab)
         End If
         If PH_CheckBox.Checked = True Then
-            Print(1, "pH" & Chr(9))
+            Print(1, "pH" & vbTab)
         End If
 
 
         If MV_CheckBox.Checked = True Then
-            Print(1, "pHmV" & Chr(9))
+            Print(1, "pHmV" & vbTab)
         End If
 
         If ORP_CheckBox.Checked = True Then
-            Print(1, "ORP (REDOX)" & Chr(9))
+            Print(1, "ORP (REDOX)" & vbTab)
         End If
 
         If DO_PC_Checkbox.Checked = True Then
-            Print(1, "DO (%Air Sat)" & Chr(9))
+            Print(1, "DO (%Air Sat)" & vbTab)
         End If
 
         If DO_CheckBox.Checked = True Then
-            Print(1, "DO (mg/L)" & Chr(9))
+            Print(1, "DO (mg/L)" & vbTab)
         End If
         If EC_CheckBox.Checked = True Then
             Print(1, "EC (uS/cm ")
-            If Data(0, 95) = "0" Then Print(1, "ABS)" & Chr(9))
-            If Data(0, 95) = "1" Then Print(1, "@20C)" & Chr(9))
-            If Data(0, 95) = "2" Then Print(1, "@25C)" & Chr(9))
+            If Data(0, 95) = "0" Then Print(1, "ABS)" & vbTab)
+            If Data(0, 95) = "1" Then Print(1, "@20C)" & vbTab)
+            If Data(0, 95) = "2" Then Print(1, "@25C)" & vbTab)
         End If
 
         If RES_CheckBox.Checked = True Then
-            Print(1, "RES (Ohms.cm)" & Chr(9))
+            Print(1, "RES (Ohms.cm)" & vbTab)
         End If
 
         If TDS_CheckBox.Checked = True Then
-            Print(1, "TDS (mg/L)" & Chr(9))
+            Print(1, "TDS (mg/L)" & vbTab)
         End If
 
 
         If SAL_CheckBox.Checked = True Then
             Print(1, "SAL (")
-            If Data(0, 96) = "0" Then Print(1, "PSU)" & Chr(9))
-            If Data(0, 96) = "1" Then Print(1, "ppt)" & Chr(9))
+            If Data(0, 96) = "0" Then Print(1, "PSU)" & vbTab)
+            If Data(0, 96) = "1" Then Print(1, "ppt)" & vbTab)
         End If
         If SSG_CheckBox.Checked = True Then
-            Print(1, "SSG (st)" & Chr(9))
+            Print(1, "SSG (st)" & vbTab)
         End If
 
         If Ammonia_Checkbox.Checked = True Then
-            Print(1, "NH3 (mg/L)" & Chr(9))
+            Print(1, "NH3 (mg/L)" & vbTab)
         End If
 
         If AUX1_CheckBox.Checked = True Then
-            Print(1, AUX1_TYP(Record) & Chr(9))
+            Print(1, AUX1_TYP(Record) & vbTab)
         End If
         If AUX2_CheckBox.Checked = True Then
-            Print(1, AUX2_TYP(Record) & Chr(9))
+            Print(1, AUX2_TYP(Record) & vbTab)
         End If
         If AUX3_CheckBox.Checked = True Then
-            Print(1, AUX3_TYP(Record) & Chr(9))
+            Print(1, AUX3_TYP(Record) & vbTab)
         End If
         If AUX4_CheckBox.Checked = True Then
-            Print(1, AUX4_TYP(Record) & Chr(9))
+            Print(1, AUX4_TYP(Record) & vbTab)
         End If
         If AUX5_CheckBox.Checked = True Then
-            Print(1, AUX5_TYP(Record) & Chr(9))
+            Print(1, AUX5_TYP(Record) & vbTab)
         End If
         If AUX6_CheckBox.Checked = True Then
-            Print(1, AUX6_TYP(Record) & Chr(9))
+            Print(1, AUX6_TYP(Record) & vbTab)
         End If
         ' Ends the header row with the same CR LF as the data rows.
         Print(1, vbCrLf)
@@ -210,22 +210,22 @@ error_handler:
             If CheckedListBox1.GetItemChecked(Record) = False Then GoTo skip_record
             ' The tag is the 1-based record number in four digits, so record 0 gives "0001".
             Print(1, Format(Record + 1, "0000"))
-            Print(1, Chr(9))
+            Print(1, vbTab)
             ' Reads the digits at indexes 2 and 3 as one number, so "1" and "1" give 11.
             month_number = CSng(Data(Record, 2)) * 10 + CSng(Data(Record, 3))
             Century = "-20"
             Call Convert_Month()
             ' Gives the date as day digits, "-", Month, then "-20" and two year digits (for
             ' example 23 becomes 2023). A tab follows, then the time as hh:mm:ss.
-            text_out = Data(Record, 0) & Data(Record, 1) & "-" & Month & Century & Data(Record, 4) & Data(Record, 5) & Chr(9) & Data(Record, 6) & Data(Record, 7) & ":" & Data(Record, 8) & Data(Record, 9) & ":" & Data(Record, 10) & Data(Record, 11)
+            text_out = Data(Record, 0) & Data(Record, 1) & "-" & Month & Century & Data(Record, 4) & Data(Record, 5) & vbTab & Data(Record, 6) & Data(Record, 7) & ":" & Data(Record, 8) & Data(Record, 9) & ":" & Data(Record, 10) & Data(Record, 11)
             Print(1, text_out)
-            Print(1, Chr(9))
+            Print(1, vbTab)
 
 
             If TEMP_CheckBox.Checked = True Then
                 text_out = Data(Record, 16) & Data(Record, 17) & Data(Record, 18) & Data(Record, 19)
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If BARO_CheckBox.Checked = True Then
@@ -234,7 +234,7 @@ error_handler:
 
                 If Data(Record, 93) = "1" Then text_out = Data(Record, 77) & Data(Record, 78) & "." & Data(Record, 79) & Data(Record, 80)
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If Depth_CheckBox.Checked = True Then
@@ -246,7 +246,7 @@ error_handler:
 
                 End If
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If TURB_CHECKBOX.Checked = True Then
@@ -255,21 +255,21 @@ error_handler:
                 ' is still written so the later columns stay in place.
                 If Data(Record, 12) = "-" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If PH_CheckBox.Checked = True Then
                 text_out = Data(Record, 21) & Data(Record, 22) & "." & Data(Record, 23) & Data(Record, 24)
                 If Data(Record, 22) = "-" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If MV_CheckBox.Checked = True Then
                 text_out = Data(Record, 81) & Data(Record, 83) & Data(Record, 84) & Data(Record, 85) & "." & Data(Record, 86)
                 If Data(Record, 83) = "-" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
 
@@ -277,42 +277,42 @@ error_handler:
                 text_out = Data(Record, 139) & Data(Record, 140) & Data(Record, 141) & Data(Record, 142) & Data(Record, 143) & "." & Data(Record, 144)
                 If Data(Record, 141) = "-" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If DO_PC_Checkbox.Checked = True Then
                 text_out = Data(Record, 45) & Data(Record, 46) & Data(Record, 47) & "." & Data(Record, 48)
                 If Data(Record, 46) = "-" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If DO_CheckBox.Checked = True Then
                 text_out = Data(Record, 50) & Data(Record, 51) & "." & Data(Record, 52) & Data(Record, 53)
                 If Data(Record, 51) = "-" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If EC_CheckBox.Checked = True Then
                 text_out = Data(Record, 54) & Data(Record, 55) & Data(Record, 56) & Data(Record, 57) & Data(Record, 58) & Data(Record, 59)
                 If Data(Record, 55) = "-" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If RES_CheckBox.Checked = True Then
                 text_out = Data(Record, 87) & Data(Record, 88) & Data(Record, 89) & Data(Record, 90) & Data(Record, 91) & Data(Record, 92)
                 If Data(Record, 88) = "-" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If TDS_CheckBox.Checked = True Then
                 text_out = Data(Record, 60) & Data(Record, 61) & Data(Record, 62) & Data(Record, 63) & Data(Record, 64) & Data(Record, 65)
                 If Data(Record, 62) = "-" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If SAL_CheckBox.Checked = True Then
@@ -320,7 +320,7 @@ error_handler:
                 If Data(Record, 96) = "1" Then text_out = Data(Record, 70) & Data(Record, 71) & "." & Data(Record, 72) & Data(Record, 73)
                 If Data(Record, 70) = "-" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
 
             End If
 
@@ -328,7 +328,7 @@ error_handler:
                 text_out = Data(Record, 74) & Data(Record, 75) & "." & Data(Record, 76)
                 If Data(Record, 75) = "-" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If Ammonia_Checkbox.Checked = True Then
@@ -337,14 +337,14 @@ error_handler:
                 ' A status of "3" leaves the cell empty.
                 If Data(Record, 320) = "3" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
             If AUX1_CheckBox.Checked = True Then
                 Call Convert_AUX1()
                 text_out = AUX1(Record)
                 If Data(Record, 164) = "3" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
 
             If AUX2_CheckBox.Checked = True Then
@@ -352,39 +352,39 @@ error_handler:
                 text_out = AUX2(Record)
                 If Data(Record, 190) = "3" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
             If AUX3_CheckBox.Checked = True Then
                 Call Convert_AUX3()
                 text_out = AUX3(Record)
                 If Data(Record, 216) = "3" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
             If AUX4_CheckBox.Checked = True Then
                 Call Convert_AUX4()
                 text_out = AUX4(Record)
                 If Data(Record, 242) = "3" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
             If AUX5_CheckBox.Checked = True Then
                 Call Convert_AUX5()
                 text_out = AUX5(Record)
                 If Data(Record, 268) = "3" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
             If AUX6_CheckBox.Checked = True Then
                 Call Convert_AUX6()
                 text_out = AUX6(Record)
                 If Data(Record, 294) = "3" Then text_out = ""
                 Print(1, text_out)
-                Print(1, Chr(9))
+                Print(1, vbTab)
             End If
             ' Each data row ends with CR LF.
-            Print(1, Chr(13))
-            Print(1, Chr(10))
+            Print(1, vbCr)
+            Print(1, vbLf)
 skip_record:
         Next
         Record = shown

@@ -86,7 +86,7 @@ Public Class SETUP_SCREEN
         ' The threshold byte sent is this percent value, from 5 to 99.
         change_lsb = Log_event_amount.Value
         CharX = "" : CharY = "" 'Incoming char variables
-        Error_box.Label1.Text = "Could not find AquaLogger " & Chr(13) & Chr(10) & "Ensure AquaLogger is connected" & Chr(13) & Chr(10) & "and the LED is on"
+        Error_box.Label1.Text = "Could not find AquaLogger " & vbCrLf & "Ensure AquaLogger is connected" & vbCrLf & "and the LED is on"
         ' Errors from a busy or silent port are skipped, so the loop moves on to the next port
         ' name. If the loop ends without a match, execution falls through to show_error.
         On Error Resume Next
@@ -123,7 +123,7 @@ show_error:
 transfer_problem:
         On Error Resume Next
         Cursor = Cursors.Arrow
-        Error_box.Label1.Text = "There was a problem with" & Chr(13) & Chr(10) & "the data transfer" & Chr(13) & Chr(10) & "Please try again"
+        Error_box.Label1.Text = "There was a problem with" & vbCrLf & "the data transfer" & vbCrLf & "Please try again"
         SerialPort1.Close()
         GoTo show_error
 
@@ -245,7 +245,7 @@ logger_found:
         Log_event_minutes.Enabled = False
         Log_event_amount.Enabled = False
         CharX = "" : CharY = ""
-        Error_box.Label1.Text = "Could not find AquaLogger " & Chr(13) & Chr(10) & "Ensure AquaLogger is connected" & Chr(13) & Chr(10) & "and the LED is on"
+        Error_box.Label1.Text = "Could not find AquaLogger " & vbCrLf & "Ensure AquaLogger is connected" & vbCrLf & "and the LED is on"
         Cursor = Cursors.WaitCursor
         On Error Resume Next
         'Search for the com port being used in the com port
@@ -274,7 +274,7 @@ show_error:
 transfer_problem:
         On Error Resume Next
         Cursor = Cursors.Arrow
-        Error_box.Label1.Text = "There was a problem with" & Chr(13) & Chr(10) & "the data transfer" & Chr(13) & Chr(10) & "Please try again"
+        Error_box.Label1.Text = "There was a problem with" & vbCrLf & "the data transfer" & vbCrLf & "Please try again"
         SerialPort1.Close()
         GoTo show_error
 
