@@ -399,14 +399,14 @@ err_open_file:
          Convert_Month()
          ' The label numbers records from 0001, then joins fields 0–1, "-", the month, "-20",
          ' fields 4–5, a space, and three time pairs from fields 6–11 separated by ":".
-         CheckedListBox1.Items.Add(Format(Record + 1, "0000") + ": " + Data(CInt(Record), 0) + Data(CInt(Record), 1) + "-" + Month + Century + Data(CInt(Record), 4) + Data(CInt(Record), 5) + " " + Data(CInt(Record), 6) + Data(CInt(Record), 7) + ":" + Data(CInt(Record), 8) + Data(CInt(Record), 9) + ":" + Data(CInt(Record), 10) + Data(CInt(Record), 11))
+         CheckedListBox1.Items.Add(Format(Record + 1, "0000") + ": " + Data(Record, 0) + Data(Record, 1) + "-" + Month + Century + Data(Record, 4) + Data(Record, 5) + " " + Data(Record, 6) + Data(Record, 7) + ":" + Data(Record, 8) + Data(Record, 9) + ":" + Data(Record, 10) + Data(Record, 11))
       Next
       ' Records whose field 17 is "-" start unchecked. CheckAllBox_Click applies the same rule, so
       ' the two places must stay in step.
       For xx = 0 To Maxrecord - 1
-         CheckedListBox1.SetItemChecked(CInt(xx), True)
-         If Data(CInt(xx), 17) = "-" Then
-            CheckedListBox1.SetItemChecked(CInt(xx), False)
+         CheckedListBox1.SetItemChecked(xx, True)
+         If Data(xx, 17) = "-" Then
+            CheckedListBox1.SetItemChecked(xx, False)
          End If
       Next
 
@@ -535,16 +535,16 @@ err_open_file:
 
       If CheckAllBox.Checked Then
          For xx = 0 To Maxrecord - 1
-            CheckedListBox1.SetItemChecked(CInt(xx), True)
-            If Data(CInt(xx), 17) = "-" Then
-               CheckedListBox1.SetItemChecked(CInt(xx), False)
+            CheckedListBox1.SetItemChecked(xx, True)
+            If Data(xx, 17) = "-" Then
+               CheckedListBox1.SetItemChecked(xx, False)
             End If
          Next
       End If
       ' Unchecking clears every record, whatever its field 17 holds.
       If CheckAllBox.Checked = False Then
          For xx = 0 To Maxrecord - 1
-            CheckedListBox1.SetItemChecked(CInt(xx), False)
+            CheckedListBox1.SetItemChecked(xx, False)
          Next
       End If
    End Sub
