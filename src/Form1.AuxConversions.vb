@@ -21,80 +21,80 @@ Partial Public Class Form1
         If Data(Record, 217) = "1" Then
             AUX3_TYPE.Text = "Ammonium"
             AUX3_UNITS(Record) = "mg/L"
-            AUX3_TYPE_SHORT = ("NH4")
-            AUX3_UNITS_SHORT = ("mg/L")
+            AUX3_TYPE_SHORT = "NH4"
+            AUX3_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 217) = "2" Then
             AUX3_TYPE.Text = "Chloride"
             AUX3_UNITS(Record) = "mg/L"
-            AUX3_TYPE_SHORT = ("Cl")
-            AUX3_UNITS_SHORT = ("mg/L")
+            AUX3_TYPE_SHORT = "Cl"
+            AUX3_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 217) = "3" Then
             AUX3_TYPE.Text = "Fluoride"
             AUX3_UNITS(Record) = "mg/L"
-            AUX3_TYPE_SHORT = (" F")
-            AUX3_UNITS_SHORT = ("mg/L")
+            AUX3_TYPE_SHORT = " F"
+            AUX3_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 217) = "4" Then
             AUX3_TYPE.Text = "Nitrate"
             AUX3_UNITS(Record) = "mg/L"
-            AUX3_TYPE_SHORT = ("NO3")
-            AUX3_UNITS_SHORT = ("mg/L")
+            AUX3_TYPE_SHORT = "NO3"
+            AUX3_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 217) = "5" Then
             AUX3_TYPE.Text = "Calcium"
             AUX3_UNITS(Record) = "mg/L"
-            AUX3_TYPE_SHORT = ("Ca2")
-            AUX3_UNITS_SHORT = ("mg/L")
+            AUX3_TYPE_SHORT = "Ca2"
+            AUX3_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 217) = "@" Then
             AUX3_TYPE.Text = "Turbidity"
             AUX3_UNITS(Record) = "NTU"
-            AUX3_TYPE_SHORT = ("TURB")
-            AUX3_UNITS_SHORT = ("NTU")
+            AUX3_TYPE_SHORT = "TURB"
+            AUX3_UNITS_SHORT = "NTU"
         End If
         If Data(Record, 217) = "A" Then
             AUX3_TYPE.Text = "Chlorophyll"
             AUX3_UNITS(Record) = "ug/L"
-            AUX3_TYPE_SHORT = ("Cphl")
-            AUX3_UNITS_SHORT = ("ug/L")
+            AUX3_TYPE_SHORT = "Cphl"
+            AUX3_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 217) = "B" Then
             AUX3_TYPE.Text = "BGA-PC"
             AUX3_UNITS(Record) = "Cells/mL"
-            AUX3_TYPE_SHORT = ("BGA-PC")
-            AUX3_UNITS_SHORT = ("C/mL")
+            AUX3_TYPE_SHORT = "BGA-PC"
+            AUX3_UNITS_SHORT = "C/mL"
         End If
         If Data(Record, 217) = "C" Then
             AUX3_TYPE.Text = "BGA-PE"
             AUX3_UNITS(Record) = "Cells/mL"
-            AUX3_TYPE_SHORT = ("BGA-PE")
-            AUX3_UNITS_SHORT = ("C/mL")
+            AUX3_TYPE_SHORT = "BGA-PE"
+            AUX3_UNITS_SHORT = "C/mL"
         End If
         If Data(Record, 217) = "D" Then
             AUX3_TYPE.Text = "Rhodamine Wt"
             AUX3_UNITS(Record) = "ug/L"
-            AUX3_TYPE_SHORT = ("Rhod")
-            AUX3_UNITS_SHORT = ("ug/L")
+            AUX3_TYPE_SHORT = "Rhod"
+            AUX3_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 217) = "E" Then
             AUX3_TYPE.Text = "Fluorescein"
             AUX3_UNITS(Record) = "ug/L"
-            AUX3_TYPE_SHORT = ("Fcein")
-            AUX3_UNITS_SHORT = ("ug/L")
+            AUX3_TYPE_SHORT = "Fcein"
+            AUX3_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 217) = "F" Then
             AUX3_TYPE.Text = "Refined Oil"
             AUX3_UNITS(Record) = "ug/L"
-            AUX3_TYPE_SHORT = ("OIL")
-            AUX3_UNITS_SHORT = ("ug/L")
+            AUX3_TYPE_SHORT = "OIL"
+            AUX3_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 217) = "G" Then
             AUX3_TYPE.Text = "CDOM"
             AUX3_UNITS(Record) = "ug/L"
-            AUX3_TYPE_SHORT = ("CDOM")
-            AUX3_UNITS_SHORT = ("ug/L")
+            AUX3_TYPE_SHORT = "CDOM"
+            AUX3_UNITS_SHORT = "ug/L"
         End If
         ' The type name is set before these checks, so it still shows when no reading is decoded.
         ' PROBE_VER holds text, and this comparison converts it to a number.
@@ -154,80 +154,80 @@ Partial Public Class Form1
         If Data(Record, 243) = "1" Then
             AUX4_TYPE.Text = "Ammonium"
             AUX4_UNITS(Record) = "mg/L"
-            AUX4_TYPE_SHORT = ("NH4")
-            AUX4_UNITS_SHORT = ("mg/L")
+            AUX4_TYPE_SHORT = "NH4"
+            AUX4_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 243) = "2" Then
             AUX4_TYPE.Text = "Chloride"
             AUX4_UNITS(Record) = "mg/L"
-            AUX4_TYPE_SHORT = ("Cl")
-            AUX4_UNITS_SHORT = ("mg/L")
+            AUX4_TYPE_SHORT = "Cl"
+            AUX4_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 243) = "3" Then
             AUX4_TYPE.Text = "Fluoride"
             AUX4_UNITS(Record) = "mg/L"
-            AUX4_TYPE_SHORT = (" F")
-            AUX4_UNITS_SHORT = ("mg/L")
+            AUX4_TYPE_SHORT = " F"
+            AUX4_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 243) = "4" Then
             AUX4_TYPE.Text = "Nitrate"
             AUX4_UNITS(Record) = "mg/L"
-            AUX4_TYPE_SHORT = ("NO3")
-            AUX4_UNITS_SHORT = ("mg/L")
+            AUX4_TYPE_SHORT = "NO3"
+            AUX4_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 243) = "5" Then
             AUX4_TYPE.Text = "Calcium"
             AUX4_UNITS(Record) = "mg/L"
-            AUX4_TYPE_SHORT = ("Ca2")
-            AUX4_UNITS_SHORT = ("mg/L")
+            AUX4_TYPE_SHORT = "Ca2"
+            AUX4_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 243) = "@" Then
             AUX4_TYPE.Text = "Turbidity"
             AUX4_UNITS(Record) = "NTU"
-            AUX4_TYPE_SHORT = ("TURB")
-            AUX4_UNITS_SHORT = ("NTU")
+            AUX4_TYPE_SHORT = "TURB"
+            AUX4_UNITS_SHORT = "NTU"
         End If
         If Data(Record, 243) = "A" Then
             AUX4_TYPE.Text = "Chlorophyll"
             AUX4_UNITS(Record) = "ug/L"
-            AUX4_TYPE_SHORT = ("Cphyl")
-            AUX4_UNITS_SHORT = ("ug/L")
+            AUX4_TYPE_SHORT = "Cphyl"
+            AUX4_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 243) = "B" Then
             AUX4_TYPE.Text = "BGA-PC"
             AUX4_UNITS(Record) = "Cells/mL"
-            AUX4_TYPE_SHORT = ("BGA-PC")
-            AUX4_UNITS_SHORT = ("C/mL")
+            AUX4_TYPE_SHORT = "BGA-PC"
+            AUX4_UNITS_SHORT = "C/mL"
         End If
         If Data(Record, 243) = "C" Then
             AUX4_TYPE.Text = "BGA-PE"
             AUX4_UNITS(Record) = "Cells/mL"
-            AUX4_TYPE_SHORT = ("BGA-PE")
-            AUX4_UNITS_SHORT = ("C/mL")
+            AUX4_TYPE_SHORT = "BGA-PE"
+            AUX4_UNITS_SHORT = "C/mL"
         End If
         If Data(Record, 243) = "D" Then
             AUX4_TYPE.Text = "Rhodamine Wt"
             AUX4_UNITS(Record) = "ug/L"
-            AUX4_TYPE_SHORT = ("Rhod")
-            AUX4_UNITS_SHORT = ("ug/L")
+            AUX4_TYPE_SHORT = "Rhod"
+            AUX4_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 243) = "E" Then
             AUX4_TYPE.Text = "Fluorescein"
             AUX4_UNITS(Record) = "ug/L"
-            AUX4_TYPE_SHORT = ("Fcein")
-            AUX4_UNITS_SHORT = ("ug/L")
+            AUX4_TYPE_SHORT = "Fcein"
+            AUX4_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 243) = "F" Then
             AUX4_TYPE.Text = "Refined Oil"
             AUX4_UNITS(Record) = "ug/L"
-            AUX4_TYPE_SHORT = ("OIL")
-            AUX4_UNITS_SHORT = ("ug/L")
+            AUX4_TYPE_SHORT = "OIL"
+            AUX4_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 243) = "G" Then
             AUX4_TYPE.Text = "CDOM"
             AUX4_UNITS(Record) = "ug/L"
-            AUX4_TYPE_SHORT = ("CDOM")
-            AUX4_UNITS_SHORT = ("ug/L")
+            AUX4_TYPE_SHORT = "CDOM"
+            AUX4_UNITS_SHORT = "ug/L"
         End If
         ' Same exits as the third channel: a probe version other than 9, an empty last digit in
         ' 241, or decimal code "3" in 242. Each leaves the reading at 0 and AUX4_TYP empty.
@@ -277,80 +277,80 @@ Partial Public Class Form1
         If Data(Record, 269) = "1" Then
             AUX5_TYPE.Text = "Ammonium"
             AUX5_UNITS(Record) = "mg/L"
-            AUX5_TYPE_SHORT = ("NH4")
-            AUX5_UNITS_SHORT = ("mg/L")
+            AUX5_TYPE_SHORT = "NH4"
+            AUX5_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 269) = "2" Then
             AUX5_TYPE.Text = "Chloride"
             AUX5_UNITS(Record) = "mg/L"
-            AUX5_TYPE_SHORT = ("Cl")
-            AUX5_UNITS_SHORT = ("mg/L")
+            AUX5_TYPE_SHORT = "Cl"
+            AUX5_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 269) = "3" Then
             AUX5_TYPE.Text = "Fluoride"
             AUX5_UNITS(Record) = "mg/L"
-            AUX5_TYPE_SHORT = (" F")
-            AUX5_UNITS_SHORT = ("mg/L")
+            AUX5_TYPE_SHORT = " F"
+            AUX5_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 269) = "4" Then
             AUX5_TYPE.Text = "Nitrate"
             AUX5_UNITS(Record) = "mg/L"
-            AUX5_TYPE_SHORT = ("NO3")
-            AUX5_UNITS_SHORT = ("mg/L")
+            AUX5_TYPE_SHORT = "NO3"
+            AUX5_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 269) = "5" Then
             AUX5_TYPE.Text = "Calcium"
             AUX5_UNITS(Record) = "mg/L"
-            AUX5_TYPE_SHORT = ("Ca2")
-            AUX5_UNITS_SHORT = ("mg/L")
+            AUX5_TYPE_SHORT = "Ca2"
+            AUX5_UNITS_SHORT = "mg/L"
         End If
         If Data(Record, 269) = "@" Then
             AUX5_TYPE.Text = "Turbidity"
             AUX5_UNITS(Record) = "NTU"
-            AUX5_TYPE_SHORT = ("TURB")
-            AUX5_UNITS_SHORT = ("NTU")
+            AUX5_TYPE_SHORT = "TURB"
+            AUX5_UNITS_SHORT = "NTU"
         End If
         If Data(Record, 269) = "A" Then
             AUX5_TYPE.Text = "Chlorophyll"
             AUX5_UNITS(Record) = "ug/L"
-            AUX5_TYPE_SHORT = ("Cphl")
-            AUX5_UNITS_SHORT = ("ug/L")
+            AUX5_TYPE_SHORT = "Cphl"
+            AUX5_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 269) = "B" Then
             AUX5_TYPE.Text = "BGA-PC"
             AUX5_UNITS(Record) = "Cells/mL"
-            AUX5_TYPE_SHORT = ("BGA-PC")
-            AUX5_UNITS_SHORT = ("C/mL")
+            AUX5_TYPE_SHORT = "BGA-PC"
+            AUX5_UNITS_SHORT = "C/mL"
         End If
         If Data(Record, 269) = "C" Then
             AUX5_TYPE.Text = "BGA-PE"
             AUX5_UNITS(Record) = "Cells/mL"
-            AUX5_TYPE_SHORT = ("BGA-PE")
-            AUX5_UNITS_SHORT = ("C/mL")
+            AUX5_TYPE_SHORT = "BGA-PE"
+            AUX5_UNITS_SHORT = "C/mL"
         End If
         If Data(Record, 269) = "D" Then
             AUX5_TYPE.Text = "Rhodamine Wt"
             AUX5_UNITS(Record) = "ug/L"
-            AUX5_TYPE_SHORT = ("Rhod")
-            AUX5_UNITS_SHORT = ("ug/L")
+            AUX5_TYPE_SHORT = "Rhod"
+            AUX5_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 269) = "E" Then
             AUX5_TYPE.Text = "Fluorescein"
             AUX5_UNITS(Record) = "ug/L"
-            AUX5_TYPE_SHORT = ("Fcein")
-            AUX5_UNITS_SHORT = ("ug/L")
+            AUX5_TYPE_SHORT = "Fcein"
+            AUX5_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 269) = "F" Then
             AUX5_TYPE.Text = "Refined Oil"
             AUX5_UNITS(Record) = "ug/L"
-            AUX5_TYPE_SHORT = ("OIL")
-            AUX5_UNITS_SHORT = ("ug/L")
+            AUX5_TYPE_SHORT = "OIL"
+            AUX5_UNITS_SHORT = "ug/L"
         End If
         If Data(Record, 269) = "G" Then
             AUX5_TYPE.Text = "CDOM"
             AUX5_UNITS(Record) = "ug/L"
-            AUX5_TYPE_SHORT = ("CDOM")
-            AUX5_UNITS_SHORT = ("ug/L")
+            AUX5_TYPE_SHORT = "CDOM"
+            AUX5_UNITS_SHORT = "ug/L"
         End If
         ' Exits on a probe version other than 9, an empty last digit in 267, or decimal code "3"
         ' in 268. Each leaves the reading at 0 and AUX5_TYP empty.

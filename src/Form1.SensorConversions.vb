@@ -7,7 +7,7 @@ Partial Public Class Form1
 
     Private Sub Convert_AUX6()
 
-        PROBE_VER(Record) = (Data(Record, 145))
+        PROBE_VER(Record) = Data(Record, 145)
 
         ' Reset first so that every early exit below leaves a reading of 0.
         AUX6(Record) = 0
@@ -145,12 +145,12 @@ Partial Public Class Form1
 
 
         If (Data(Record, 294) = "1") Then             ' note data has a decimal
-            AUX6(Record) = (AUX6(Record)) / 10
+            AUX6(Record) = AUX6(Record) / 10
             AUX6_OUT.Text = Format(AUX6(Record), "###,##0.0") & " " & AUX6_UNITS(Record)
         End If
 
         If (Data(Record, 294) = "2") Then             ' note data has a decimal
-            AUX6(Record) = (AUX6(Record)) / 100
+            AUX6(Record) = AUX6(Record) / 100
             AUX6_OUT.Text = Format(AUX6(Record), "###,##0.00") & " " & AUX6_UNITS(Record)
         End If
 
@@ -159,7 +159,7 @@ Partial Public Class Form1
     Private Sub Convert_AUX7()
 
         ' Field 145 holds the firmware version that is compared with 9 below.
-        PROBE_VER(Record) = (Data(Record, 145))
+        PROBE_VER(Record) = Data(Record, 145)
 
         AUX7(Record) = 0
         AUX7_OUT.Text = "-----"
@@ -187,8 +187,8 @@ Partial Public Class Form1
         AUX7(Record) = digit(1) + digit(2) + digit(3) + digit(4) + digit(5) + digit(6)
 
 
-        If (Data(Record, 320) = "1") Then AUX7(Record) = (AUX7(Record)) / 10 ' decimal
-        If (Data(Record, 320) = "2") Then AUX7(Record) = (AUX7(Record)) / 100 ' decimal
+        If (Data(Record, 320) = "1") Then AUX7(Record) = AUX7(Record) / 10 ' decimal
+        If (Data(Record, 320) = "2") Then AUX7(Record) = AUX7(Record) / 100 ' decimal
 
 
         ' The unit and the two decimal places are fixed here, whatever field 320 says. On an early
@@ -210,7 +210,7 @@ Partial Public Class Form1
             digit(1) = Data(Record, 16)
         End If
         digit(2) = Data(Record, 17)
-        If (Data(Record, 18)) <> "." Then digit(3) = Data(Record, 18)
+        If Data(Record, 18) <> "." Then digit(3) = Data(Record, 18)
         digit(4) = Data(Record, 19)
         digit(1) = digit(1) * 10
         digit(4) = digit(4) * 0.1
@@ -220,8 +220,8 @@ Partial Public Class Form1
 
         ' With no point in field 18, the first three digits are read as a whole number and field
         ' 19 is ignored: "1234" gives 123, and "-123" gives -12, the "-" again counting as 0.
-        If (Data(Record, 18)) <> "." Then ' decimal is present in the data
-            If (Data(Record, 16)) <> "-" Then digit(1) = Data(Record, 16)
+        If Data(Record, 18) <> "." Then ' decimal is present in the data
+            If Data(Record, 16) <> "-" Then digit(1) = Data(Record, 16)
             digit(2) = Data(Record, 17)
             digit(3) = Data(Record, 18)
             digit(4) = Data(Record, 19)
@@ -233,7 +233,7 @@ Partial Public Class Form1
 
 
         ' The sign is applied last so both layouts are negated the same way: "-5.2" gives -5.2.
-        If (Data(Record, 16)) = "-" Then temp(Record) = temp(Record) * -1
+        If Data(Record, 16) = "-" Then temp(Record) = temp(Record) * -1
 
     End Sub
 
@@ -344,18 +344,18 @@ Partial Public Class Form1
         digit(2) = Data(Record, 13)
         ' digit is shared scratch, so digit(3) keeps an earlier value here. The "." path below never
         ' reads it.
-        If (Data(Record, 14)) <> "." Then digit(3) = Data(Record, 14)
+        If Data(Record, 14) <> "." Then digit(3) = Data(Record, 14)
         digit(4) = Data(Record, 15)
 
         ' When field 14 is ".", the layout is "dd.d": "12.3" gives 12.3. Otherwise the four digits
         ' form a whole number: "0123" gives 123.
-        If (Data(Record, 14)) = "." Then
+        If Data(Record, 14) = "." Then
             digit(1) = digit(1) * 10
             digit(4) = digit(4) * 0.1
             turb(Record) = digit(1) + digit(2) + digit(4)
         End If
 
-        If (Data(Record, 14)) <> "." Then ' decimal is present in the data
+        If Data(Record, 14) <> "." Then ' decimal is present in the data
             digit(1) = digit(1) * 1000
             digit(2) = digit(2) * 100
             digit(3) = digit(3) * 10

@@ -102,8 +102,8 @@ Public Class SETUP_SCREEN
                 SerialPort1.ReadTimeout = 200
                 ' ReadByte returns an Integer, so the string holds its decimal text. The logger
                 ' answers with "$$", which is why both bytes are compared with "36".
-                CharX = (SerialPort1.ReadByte) 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
-                CharY = (SerialPort1.ReadByte)
+                CharX = SerialPort1.ReadByte 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
+                CharY = SerialPort1.ReadByte
                 If CharX = "36" And CharY = "36" Then GoTo logger_found 'if the special charaters are read then the communication is ok, connection found
                 SerialPort1.Close()
             End If
@@ -154,8 +154,8 @@ logger_found:
         'transmission complete
 
         'Transmission of data complete, now to read data back from logger
-        CharX = (SerialPort1.ReadByte) 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
-        CharY = (SerialPort1.ReadByte)  'Second byte should be the value 36 
+        CharX = SerialPort1.ReadByte 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
+        CharY = SerialPort1.ReadByte  'Second byte should be the value 36 
         If CharX <> "36" Or CharY <> "36" Then GoTo transfer_problem
 
         ' The reply is "$$", then 14 setting bytes, then "$$" again. A missing marker at either
@@ -165,8 +165,8 @@ logger_found:
         Next xx
 
         CharX = "" : CharY = ""
-        CharX = (SerialPort1.ReadByte) 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
-        CharY = (SerialPort1.ReadByte)  'Second byte should be the value 36 
+        CharX = SerialPort1.ReadByte 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
+        CharY = SerialPort1.ReadByte  'Second byte should be the value 36 
         If CharX <> "36" Or CharY <> "36" Then GoTo transfer_problem         'End of data reached, now display data
 
         SerialPort1.Close()
@@ -255,8 +255,8 @@ logger_found:
                 SerialPort1.Open() 'Open com port if not already open
                 SerialPort1.Write("a") 'Request data from logger
                 SerialPort1.ReadTimeout = 200
-                CharX = (SerialPort1.ReadByte) 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
-                CharY = (SerialPort1.ReadByte)
+                CharX = SerialPort1.ReadByte 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
+                CharY = SerialPort1.ReadByte
                 If CharX = "36" And CharY = "36" Then GoTo logger_found 'if the special charaters are read then the communication is ok, connection found
                 SerialPort1.Close()
             End If
@@ -286,8 +286,8 @@ logger_found:
 
         CharX = ""
         CharY = ""
-        CharX = (SerialPort1.ReadByte) 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
-        CharY = (SerialPort1.ReadByte)  'Second byte should be the value 36 
+        CharX = SerialPort1.ReadByte 'First byte should be the ascii value 36 if logger is connected ( the '$' symbol )
+        CharY = SerialPort1.ReadByte  'Second byte should be the value 36 
         If CharX <> "36" Or CharY <> "36" Then GoTo transfer_problem         'End of data reached, now display data
 
         SerialPort1.Close()
@@ -314,8 +314,8 @@ logger_found:
         Actual_minutes.Text = data(6)
         ' The log interval is loaded before the event interval because the ValueChanged handlers
         ' clamp the event interval to the log interval as it stands at that moment.
-        Log_hours.Value = (data(5))
-        Log_minutes.Value = (data(6))
+        Log_hours.Value = data(5)
+        Log_minutes.Value = data(6)
         If data(7) = 1 Then Actual_enabled.Text = " Enabled"
         If data(7) = 0 Then Actual_enabled.Text = " Disabled"
         ' Ticking this box fires Log_event_enabled_CheckedChanged, which overwrites the event
@@ -346,15 +346,15 @@ logger_found:
         ' While CLEAN_PROBE_ENABLED is unchecked, the CLEAN_PROBE handler puts this back to 0, so it
         ' is ticked when the logger cleans its probe.
         CLEAN_PROBE_ENABLED.Checked = data(11) > 0
-        CLEAN_PROBE.Value = (data(11))
+        CLEAN_PROBE.Value = data(11)
         Log_event_amount.Refresh() : CLEAN_PROBE.Refresh()
         Actual_clean.Text = "" : Actual_clean.Text = data(11)
         If data(11) > 0 Then Actual_clean.Enabled = True : Label5.Enabled = True
         If data(11) = 0 Then Actual_clean.Enabled = False : Label5.Enabled = False
         Actual_event_hours.Text = data(9)
         Actual_event_minutes.Text = data(10)
-        Log_event_hours.Value = (data(9))
-        Log_event_minutes.Value = (data(10))
+        Log_event_hours.Value = data(9)
+        Log_event_minutes.Value = data(10)
         Actual_amount.Text = data(12)
         If data(13) = 1 Then EC_correction.Text = " None"
         If data(13) = 2 Then EC_correction.Text = " 20C"
@@ -375,7 +375,7 @@ logger_found:
             ' Starts the event interval at half the log hours, rounded up to a whole hour, for
             ' example 4 h gives 2 h and 1 h gives 1 h. The minutes start at the current lowest log
             ' minute, which is 0 or 1.
-            Log_event_hours.Value = Math.Ceiling((Log_hours.Value) / 2)
+            Log_event_hours.Value = Math.Ceiling(Log_hours.Value / 2)
             Log_event_minutes.Value = Log_minutes.Minimum
         End If
         If Log_event_enabled.Checked = False Then
