@@ -10,7 +10,7 @@ Public Class SETUP_SCREEN
     ''' <summary>
     ''' Set to 1 when the sensor byte carries the clean-probe flag, otherwise 0.
     ''' </summary>
-    Dim logger_type As Single 'Single type
+    Dim logger_type As Single
 
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -18,44 +18,44 @@ Public Class SETUP_SCREEN
         Me.Close()
     End Sub
 
-    Dim d As DateTime 'DateTime 
-    Dim t As DateTime 'DateTime 
-    Dim new_log_hours As Single 'Single
-    Dim new_log_minutes As Single 'Single
-    Dim new_event_enabled As Single 'Single
-    Dim new_sensor As Single 'Single
-    Dim new_event_hours As Single 'Single
-    Dim new_event_minutes As Single 'Single
-    Dim new_event_change As Single 'Single
-    Dim new_ec_correction As Single 'Single
-    Dim log_interval As String 'String
-    Dim logger_hours As Single 'Single
-    Dim logger_minutes As Single 'Single
-    Dim logger_day As Single 'Single
-    Dim logger_month As Single 'Single
-    Dim logger_year As Single 'Single
-    Dim logger_event_enabled As Single 'Single
-    Dim logger_sensor As Single 'Single
-    Dim logger_event_hours As Single 'Single
-    Dim logger_event_minutes As Single 'Single
-    Dim logger_change As Single 'Single
-    Dim CharX As String 'String
-    Dim CharY As String 'String
-    Dim text_out As String 'String
-    Dim xx As Single 'Single
+    Dim d As DateTime
+    Dim t As DateTime
+    Dim new_log_hours As Single
+    Dim new_log_minutes As Single
+    Dim new_event_enabled As Single
+    Dim new_sensor As Single
+    Dim new_event_hours As Single
+    Dim new_event_minutes As Single
+    Dim new_event_change As Single
+    Dim new_ec_correction As Single
+    Dim log_interval As String
+    Dim logger_hours As Single
+    Dim logger_minutes As Single
+    Dim logger_day As Single
+    Dim logger_month As Single
+    Dim logger_year As Single
+    Dim logger_event_enabled As Single
+    Dim logger_sensor As Single
+    Dim logger_event_hours As Single
+    Dim logger_event_minutes As Single
+    Dim logger_change As Single
+    Dim CharX As String
+    Dim CharY As String
+    Dim text_out As String
+    Dim xx As Single
     ''' <summary>
     ''' Indices 0 to 13 hold the settings block read from the logger.
     ''' </summary>
-    Dim data(14) As Single 'Single
+    Dim data(14) As Single
     Dim clean_every As Single
     Dim change_lsb As Single
-    Dim mem_minutes As Single 'Single
-    Dim event_minutes As Single 'Single
-    Dim mem_days As Single 'Single
-    Dim mem_sets As Single 'Single
-    Dim event_sets As Single 'Single
-    Dim month As String 'String
-    Dim logger_ec_correction As Single 'Single
+    Dim mem_minutes As Single
+    Dim event_minutes As Single
+    Dim mem_days As Single
+    Dim mem_sets As Single
+    Dim event_sets As Single
+    Dim month As String
+    Dim logger_ec_correction As Single
 
 
     ''' <summary>
